@@ -1,0 +1,600 @@
+#pragma warning disable 108
+namespace WSESSIONLib {
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Subscribes .NET handlers to the component's data-watch events through its connection point.
+    /// Each added handler gets its own sink object and its own Advise cookie, so the component
+    /// holds one connection per handler.
+    /// </summary>
+    internal sealed class IDataWatchEvents_EventProvider : IDataWatchEvents_Event, System.IDisposable {
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
+        
+        private System.Collections.ArrayList m_aEventSinkHelpers;
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPoint m_ConnectionPoint;
+        
+        /// <summary>
+        /// Runs on the first add, and again on the next add after the last handler has been
+        /// removed, because that removal nulls both the connection point and the sink list.
+        /// </summary>
+        private void Init() {
+            System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
+            System.Guid tempGUID;
+            // These sixteen bytes are the ID of the outgoing event interface to look up.
+            // Guid(byte[]) accepts only an array of exactly this length.
+            byte[] tempBytes = new byte[16];
+            tempBytes[0]= (byte)198;
+            tempBytes[1]= (byte)118;
+            tempBytes[2]= (byte)98;
+            tempBytes[3]= (byte)3;
+            tempBytes[4]= (byte)116;
+            tempBytes[5]= (byte)241;
+            tempBytes[6]= (byte)210;
+            tempBytes[7]= (byte)17;
+            tempBytes[8]= (byte)137;
+            tempBytes[9]= (byte)74;
+            tempBytes[10]= (byte)0;
+            tempBytes[11]= (byte)16;
+            tempBytes[12]= (byte)75;
+            tempBytes[13]= (byte)176;
+            tempBytes[14]= (byte)178;
+            tempBytes[15]= (byte)160;
+            tempGUID = new System.Guid(tempBytes);
+            // If the container has no connection point for this ID, the call throws.
+            // m_ConnectionPoint then stays null, so the next add retries Init.
+            m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
+            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_aEventSinkHelpers = new System.Collections.ArrayList();
+        }
+        
+        public void add_Found(IDataWatchEvents_FoundEventHandler handler) {
+            // Locking on this instance serializes adds with removes, which may null the connection
+            // point and the list while another thread is using them.
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint == null)) {
+                    this.Init();
+                }
+                IDataWatchEvents_SinkHelper tempSinkHelper = new IDataWatchEvents_SinkHelper();
+                int tempCookie = 0;
+                // Advise hands the sink to the component. The returned cookie is the only way to
+                // disconnect that sink later, so it is kept on the sink itself.
+                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
+                tempSinkHelper.m_dwCookie = tempCookie;
+                tempSinkHelper.m_FoundDelegate = handler;
+                // Adding the same handler twice creates two sinks. The handler then runs twice per
+                // event and needs two removes.
+                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public void remove_Found(IDataWatchEvents_FoundEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                // The list is null when nothing was ever added or the last handler was already
+                // removed, so there is nothing to disconnect.
+                if ((m_aEventSinkHelpers == null)) {
+                    return;
+                }
+                // The count is read before any removal, so a value of 1 means the matching sink is
+                // the only one left.
+                int tempCounter = m_aEventSinkHelpers.Count;
+                int tempCounter2 = 0;
+                if ((0 < tempCounter)) {
+                    do  {
+                        IDataWatchEvents_SinkHelper tempSinkHelper = ((IDataWatchEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        // Delegate equality compares target and method, so a separately created
+                        // delegate for the same method matches. Only the first match is removed. A
+                        // handler that was never added leaves everything unchanged.
+                        if (((tempSinkHelper.m_FoundDelegate != null) 
+                                    && tempSinkHelper.m_FoundDelegate.Equals(handler))) {
+                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            // This disconnects only this sink; the other handlers stay advised on
+                            // the shared connection point.
+                            m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                            if ((1 < tempCounter)) {
+                                break;
+                            }
+                            // With no sinks left, the connection point is released and both fields
+                            // are nulled, which sends the next add back through Init.
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            m_ConnectionPoint = null;
+                            m_aEventSinkHelpers = null;
+                            break;
+                        }
+                        tempCounter2 = (tempCounter2 + 1);
+                    }
+                    while ((tempCounter2 < tempCounter));
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public IDataWatchEvents_EventProvider(object container) {
+            // The cast fails for an object that is not a connection point container. Nothing is
+            // advised until the first handler is added.
+            m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
+        }
+        
+        public void Dispose() {
+            this.Finalize();
+            System.GC.SuppressFinalize(this);
+        }
+    }
+
+    /// <summary>
+    /// Same pattern for the capture Full event: one sink and one cookie per handler on a lazily
+    /// found connection point.
+    /// </summary>
+    internal sealed class ICaptureEvents_EventProvider : ICaptureEvents_Event, System.IDisposable {
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
+        
+        private System.Collections.ArrayList m_aEventSinkHelpers;
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPoint m_ConnectionPoint;
+        
+        private void Init() {
+            System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
+            System.Guid tempGUID;
+            // Sixteen-byte ID of the capture event interface; it must match what the component
+            // exposes.
+            byte[] tempBytes = new byte[16];
+            tempBytes[0]= (byte)119;
+            tempBytes[1]= (byte)36;
+            tempBytes[2]= (byte)1;
+            tempBytes[3]= (byte)135;
+            tempBytes[4]= (byte)134;
+            tempBytes[5]= (byte)237;
+            tempBytes[6]= (byte)210;
+            tempBytes[7]= (byte)17;
+            tempBytes[8]= (byte)137;
+            tempBytes[9]= (byte)71;
+            tempBytes[10]= (byte)0;
+            tempBytes[11]= (byte)16;
+            tempBytes[12]= (byte)75;
+            tempBytes[13]= (byte)176;
+            tempBytes[14]= (byte)178;
+            tempBytes[15]= (byte)160;
+            tempGUID = new System.Guid(tempBytes);
+            m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
+            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_aEventSinkHelpers = new System.Collections.ArrayList();
+        }
+        
+        public void add_Full(ICaptureEvents_FullEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint == null)) {
+                    this.Init();
+                }
+                ICaptureEvents_SinkHelper tempSinkHelper = new ICaptureEvents_SinkHelper();
+                int tempCookie = 0;
+                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
+                tempSinkHelper.m_dwCookie = tempCookie;
+                tempSinkHelper.m_FullDelegate = handler;
+                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public void remove_Full(ICaptureEvents_FullEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_aEventSinkHelpers == null)) {
+                    return;
+                }
+                // Captured before removal: a value of 1 means this removal leaves no sinks.
+                int tempCounter = m_aEventSinkHelpers.Count;
+                int tempCounter2 = 0;
+                if ((0 < tempCounter)) {
+                    do  {
+                        ICaptureEvents_SinkHelper tempSinkHelper = ((ICaptureEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        if (((tempSinkHelper.m_FullDelegate != null) 
+                                    && tempSinkHelper.m_FullDelegate.Equals(handler))) {
+                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                            if ((1 < tempCounter)) {
+                                break;
+                            }
+                            // The last handler is gone, so the connection point is released and
+                            // the next add runs Init again.
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            m_ConnectionPoint = null;
+                            m_aEventSinkHelpers = null;
+                            break;
+                        }
+                        tempCounter2 = (tempCounter2 + 1);
+                    }
+                    while ((tempCounter2 < tempCounter));
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public ICaptureEvents_EventProvider(object container) {
+            m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
+        }
+        
+        public void Dispose() {
+            this.Finalize();
+            System.GC.SuppressFinalize(this);
+        }
+    }
+
+    /// <summary>
+    /// Same pattern for the trigger Change event: one sink and one cookie per handler on a lazily
+    /// found connection point.
+    /// </summary>
+    internal sealed class ITriggerEvents_EventProvider : ITriggerEvents_Event, System.IDisposable {
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
+        
+        private System.Collections.ArrayList m_aEventSinkHelpers;
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPoint m_ConnectionPoint;
+        
+        private void Init() {
+            System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
+            System.Guid tempGUID;
+            // Sixteen-byte ID of the trigger event interface.
+            byte[] tempBytes = new byte[16];
+            tempBytes[0]= (byte)24;
+            tempBytes[1]= (byte)6;
+            tempBytes[2]= (byte)4;
+            tempBytes[3]= (byte)84;
+            tempBytes[4]= (byte)143;
+            tempBytes[5]= (byte)226;
+            tempBytes[6]= (byte)210;
+            tempBytes[7]= (byte)17;
+            tempBytes[8]= (byte)137;
+            tempBytes[9]= (byte)58;
+            tempBytes[10]= (byte)0;
+            tempBytes[11]= (byte)16;
+            tempBytes[12]= (byte)75;
+            tempBytes[13]= (byte)176;
+            tempBytes[14]= (byte)178;
+            tempBytes[15]= (byte)160;
+            tempGUID = new System.Guid(tempBytes);
+            m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
+            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_aEventSinkHelpers = new System.Collections.ArrayList();
+        }
+        
+        public void add_Change(ITriggerEvents_ChangeEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint == null)) {
+                    this.Init();
+                }
+                ITriggerEvents_SinkHelper tempSinkHelper = new ITriggerEvents_SinkHelper();
+                int tempCookie = 0;
+                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
+                tempSinkHelper.m_dwCookie = tempCookie;
+                tempSinkHelper.m_ChangeDelegate = handler;
+                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public void remove_Change(ITriggerEvents_ChangeEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_aEventSinkHelpers == null)) {
+                    return;
+                }
+                // Captured before removal: a value of 1 means this removal leaves no sinks.
+                int tempCounter = m_aEventSinkHelpers.Count;
+                int tempCounter2 = 0;
+                if ((0 < tempCounter)) {
+                    do  {
+                        ITriggerEvents_SinkHelper tempSinkHelper = ((ITriggerEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        if (((tempSinkHelper.m_ChangeDelegate != null) 
+                                    && tempSinkHelper.m_ChangeDelegate.Equals(handler))) {
+                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                            if ((1 < tempCounter)) {
+                                break;
+                            }
+                            // The last handler is gone, so the connection point is released and
+                            // the next add runs Init again.
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            m_ConnectionPoint = null;
+                            m_aEventSinkHelpers = null;
+                            break;
+                        }
+                        tempCounter2 = (tempCounter2 + 1);
+                    }
+                    while ((tempCounter2 < tempCounter));
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public ITriggerEvents_EventProvider(object container) {
+            m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
+        }
+        
+        public void Dispose() {
+            this.Finalize();
+            System.GC.SuppressFinalize(this);
+        }
+    }
+
+    /// <summary>
+    /// Click and DblClick share one connection point and one sink list. Each sink carries only one
+    /// of the two delegates, so the removes skip sinks whose delegate of their own kind is null.
+    /// </summary>
+    internal sealed class IHotSpotEvents_EventProvider : IHotSpotEvents_Event, System.IDisposable {
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
+        
+        private System.Collections.ArrayList m_aEventSinkHelpers;
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPoint m_ConnectionPoint;
+        
+        private void Init() {
+            System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
+            System.Guid tempGUID;
+            // Sixteen-byte ID of the hotspot event interface, used for both click kinds.
+            byte[] tempBytes = new byte[16];
+            tempBytes[0]= (byte)103;
+            tempBytes[1]= (byte)197;
+            tempBytes[2]= (byte)117;
+            tempBytes[3]= (byte)131;
+            tempBytes[4]= (byte)72;
+            tempBytes[5]= (byte)231;
+            tempBytes[6]= (byte)210;
+            tempBytes[7]= (byte)17;
+            tempBytes[8]= (byte)137;
+            tempBytes[9]= (byte)66;
+            tempBytes[10]= (byte)0;
+            tempBytes[11]= (byte)16;
+            tempBytes[12]= (byte)75;
+            tempBytes[13]= (byte)176;
+            tempBytes[14]= (byte)178;
+            tempBytes[15]= (byte)160;
+            tempGUID = new System.Guid(tempBytes);
+            m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
+            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_aEventSinkHelpers = new System.Collections.ArrayList();
+        }
+        
+        public void add_DblClick(IHotSpotEvents_DblClickEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint == null)) {
+                    this.Init();
+                }
+                IHotSpotEvents_SinkHelper tempSinkHelper = new IHotSpotEvents_SinkHelper();
+                int tempCookie = 0;
+                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
+                tempSinkHelper.m_dwCookie = tempCookie;
+                tempSinkHelper.m_DblClickDelegate = handler;
+                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public void remove_DblClick(IHotSpotEvents_DblClickEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_aEventSinkHelpers == null)) {
+                    return;
+                }
+                // This counts sinks of both kinds. With one click and one double-click handler,
+                // removing either leaves the connection point open.
+                int tempCounter = m_aEventSinkHelpers.Count;
+                int tempCounter2 = 0;
+                if ((0 < tempCounter)) {
+                    do  {
+                        IHotSpotEvents_SinkHelper tempSinkHelper = ((IHotSpotEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        if (((tempSinkHelper.m_DblClickDelegate != null) 
+                                    && tempSinkHelper.m_DblClickDelegate.Equals(handler))) {
+                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                            if ((1 < tempCounter)) {
+                                break;
+                            }
+                            // This is reached only when the removed sink was the only one of
+                            // either kind.
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            m_ConnectionPoint = null;
+                            m_aEventSinkHelpers = null;
+                            break;
+                        }
+                        tempCounter2 = (tempCounter2 + 1);
+                    }
+                    while ((tempCounter2 < tempCounter));
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public void add_Click(IHotSpotEvents_ClickEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint == null)) {
+                    this.Init();
+                }
+                IHotSpotEvents_SinkHelper tempSinkHelper = new IHotSpotEvents_SinkHelper();
+                int tempCookie = 0;
+                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
+                tempSinkHelper.m_dwCookie = tempCookie;
+                tempSinkHelper.m_ClickDelegate = handler;
+                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public void remove_Click(IHotSpotEvents_ClickEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_aEventSinkHelpers == null)) {
+                    return;
+                }
+                // This counts sinks of both kinds, so removing the last Click handler keeps the
+                // connection point while any DblClick handler remains.
+                int tempCounter = m_aEventSinkHelpers.Count;
+                int tempCounter2 = 0;
+                if ((0 < tempCounter)) {
+                    do  {
+                        IHotSpotEvents_SinkHelper tempSinkHelper = ((IHotSpotEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        if (((tempSinkHelper.m_ClickDelegate != null) 
+                                    && tempSinkHelper.m_ClickDelegate.Equals(handler))) {
+                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                            if ((1 < tempCounter)) {
+                                break;
+                            }
+                            // This is reached only when no DblClick or Click sink remains.
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            m_ConnectionPoint = null;
+                            m_aEventSinkHelpers = null;
+                            break;
+                        }
+                        tempCounter2 = (tempCounter2 + 1);
+                    }
+                    while ((tempCounter2 < tempCounter));
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public IHotSpotEvents_EventProvider(object container) {
+            m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
+        }
+        
+        public void Dispose() {
+            this.Finalize();
+            System.GC.SuppressFinalize(this);
+        }
+    }
+
+    /// <summary>
+    /// Same pattern for the dock bar HeightChanged event: one sink and one cookie per handler on a
+    /// lazily found connection point.
+    /// </summary>
+    internal sealed class _DDockBarEvents_EventProvider : _DDockBarEvents_Event, System.IDisposable {
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPointContainer m_ConnectionPointContainer;
+        
+        private System.Collections.ArrayList m_aEventSinkHelpers;
+        
+        private System.Runtime.InteropServices.UCOMIConnectionPoint m_ConnectionPoint;
+        
+        private void Init() {
+            System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
+            System.Guid tempGUID;
+            // Sixteen-byte ID of the dock bar event interface.
+            byte[] tempBytes = new byte[16];
+            tempBytes[0]= (byte)232;
+            tempBytes[1]= (byte)140;
+            tempBytes[2]= (byte)251;
+            tempBytes[3]= (byte)143;
+            tempBytes[4]= (byte)134;
+            tempBytes[5]= (byte)108;
+            tempBytes[6]= (byte)209;
+            tempBytes[7]= (byte)17;
+            tempBytes[8]= (byte)171;
+            tempBytes[9]= (byte)57;
+            tempBytes[10]= (byte)0;
+            tempBytes[11]= (byte)160;
+            tempBytes[12]= (byte)36;
+            tempBytes[13]= (byte)112;
+            tempBytes[14]= (byte)152;
+            tempBytes[15]= (byte)48;
+            tempGUID = new System.Guid(tempBytes);
+            m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
+            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_aEventSinkHelpers = new System.Collections.ArrayList();
+        }
+        
+        public void add_HeightChanged(_DDockBarEvents_HeightChangedEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint == null)) {
+                    this.Init();
+                }
+                _DDockBarEvents_SinkHelper tempSinkHelper = new _DDockBarEvents_SinkHelper();
+                int tempCookie = 0;
+                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
+                tempSinkHelper.m_dwCookie = tempCookie;
+                tempSinkHelper.m_HeightChangedDelegate = handler;
+                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public void remove_HeightChanged(_DDockBarEvents_HeightChangedEventHandler handler) {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_aEventSinkHelpers == null)) {
+                    return;
+                }
+                // Captured before removal: a value of 1 means this removal leaves no sinks.
+                int tempCounter = m_aEventSinkHelpers.Count;
+                int tempCounter2 = 0;
+                if ((0 < tempCounter)) {
+                    do  {
+                        _DDockBarEvents_SinkHelper tempSinkHelper = ((_DDockBarEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        if (((tempSinkHelper.m_HeightChangedDelegate != null) 
+                                    && tempSinkHelper.m_HeightChangedDelegate.Equals(handler))) {
+                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                            if ((1 < tempCounter)) {
+                                break;
+                            }
+                            // The last handler is gone, so the connection point is released and
+                            // the next add runs Init again.
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            m_ConnectionPoint = null;
+                            m_aEventSinkHelpers = null;
+                            break;
+                        }
+                        tempCounter2 = (tempCounter2 + 1);
+                    }
+                    while ((tempCounter2 < tempCounter));
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
+        public _DDockBarEvents_EventProvider(object container) {
+            m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
+        }
+        
+        public void Dispose() {
+            this.Finalize();
+            System.GC.SuppressFinalize(this);
+        }
+    }
+}
+#pragma warning restore 108

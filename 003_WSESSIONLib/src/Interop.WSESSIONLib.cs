@@ -1,0 +1,337 @@
+namespace WSESSIONLib
+{
+
+
+    // Summary:
+    //     Provides the type for the sink helper for the thread-safe events defined in the
+    //     _DSessionEvents interface.
+    [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
+    public sealed class _DSessionEvents_SinkHelper : _DSessionEvents
+    {
+        /// <summary>
+        /// One public delegate field per event, and each holds at most one handler target, which
+        /// may be a multicast delegate. Anything with access can replace or clear a field directly.
+        /// </summary>
+        public _DSessionEvents_RequestLockSizeEventHandler m_RequestLockSizeDelegate;
+        public _DSessionEvents_RequestEnableEventHandler m_RequestEnableDelegate;
+        public _DSessionEvents_RequestAlwaysOnTopEventHandler m_RequestAlwaysOnTopDelegate;
+        public _DSessionEvents_ShowStatusBarEventHandler m_ShowStatusBarDelegate;
+        public _DSessionEvents_AnotherEventHandler m_AnotherDelegate;
+        public _DSessionEvents_CaptionChangedEventHandler m_CaptionChangedDelegate;
+        public _DSessionEvents_RequestResizeEventHandler m_RequestResizeDelegate;
+        public _DSessionEvents_OpenedEventHandler m_OpenedDelegate;
+        public _DSessionEvents_AboutEventHandler m_AboutDelegate;
+        public _DSessionEvents_RequireDockBarEventHandler m_RequireDockBarDelegate;
+        public _DSessionEvents_ExitEventHandler m_ExitDelegate;
+        public _DSessionEvents_SaveAsEventHandler m_SaveAsDelegate;
+        public _DSessionEvents_SaveEventHandler m_SaveDelegate;
+        public _DSessionEvents_OpenEventHandler m_OpenDelegate;
+        /// <summary>
+        /// Connection token for this sink's event subscription; 0 means no connection is recorded.
+        /// Each sink is built with 0 and holds its own token.
+        /// </summary>
+        public int m_dwCookie;
+
+
+        // Summary:
+        //     Raises the RequestLockSize event.
+        //
+        // Parameters:
+        //   a:
+        //     The value of the VARIANT_BOOL parameter of the RequestLockSize event.
+        public void RequestLockSize(bool a)
+        {
+            // All event methods here follow one rule: call the stored handler only if one is set,
+            // otherwise return quietly. A missing handler is never an error, and the event is
+            // simply dropped.
+            if (m_RequestLockSizeDelegate != null)
+            {
+                // The field is read once for the check and again for the call. If another thread
+                // clears it in between, the call sees null and throws NullReferenceException.
+                m_RequestLockSizeDelegate(a);
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the RequestEnable event.
+        //
+        // Parameters:
+        //   a:
+        //     The value of the VARIANT_BOOL parameter of the RequestEnable event.
+        public void RequestEnable(bool a)
+        {
+            if (m_RequestEnableDelegate != null)
+            {
+                m_RequestEnableDelegate(a);
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the RequestAlwaysOnTop event.
+        //
+        // Parameters:
+        //   a:
+        //     The value of the VARIANT_BOOL parameter of the RequestAlwaysOnTop event.
+        //
+        //   b:
+        //     The value of the ref VARIANT_BOOL parameter of the RequestAlwaysOnTop event.
+        public void RequestAlwaysOnTop(bool a, ref bool b)
+        {
+            if (m_RequestAlwaysOnTopDelegate != null)
+            {
+                // b is passed by ref, so a value the handler writes into it is what the caller
+                // sees once this method returns. With no handler set, b keeps the value the caller
+                // sent.
+                m_RequestAlwaysOnTopDelegate(a, ref b);
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the ShowStatusBar event.
+        //
+        // Parameters:
+        //   a:
+        //     The value of the ref VARIANT_BOOL parameter of the ShowStatusBar event.
+        public void ShowStatusBar(ref bool a)
+        {
+            if (m_ShowStatusBarDelegate != null)
+            {
+                // a is passed by ref; the handler's write to it reaches the caller. With no
+                // handler, a comes back unchanged.
+                m_ShowStatusBarDelegate(ref a);
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the Another event.
+        //
+        // Parameters:
+        //   a:
+        //     The value of the BSTR parameter of the Another event.
+        //
+        //   b:
+        //     The value of the VARIANT_BOOL parameter of the Another event.
+        public void Another(string a, bool b)
+        {
+            if (m_AnotherDelegate != null)
+            {
+                m_AnotherDelegate(a, b);
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the CaptionChanged event.
+        public void CaptionChanged()
+        {
+            if (m_CaptionChangedDelegate != null)
+            {
+                m_CaptionChangedDelegate();
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the RequestResize event.
+        //
+        // Parameters:
+        //   a:
+        //     The value of the long parameter of the RequestResize event.
+        //
+        //   b:
+        //     The value of the long parameter of the RequestResize event.
+        //
+        //   c:
+        //     The value of the long parameter of the RequestResize event.
+        //
+        //   d:
+        //     The value of the long parameter of the RequestResize event.
+        //
+        //   e:
+        //     The value of the long parameter of the RequestResize event.
+        public void RequestResize(int a, int b, int c, int d, int e)
+        {
+            // The five values go to the handler unchanged and in the same order; no range or sign
+            // check is made here.
+            if (m_RequestResizeDelegate != null)
+            {
+                m_RequestResizeDelegate(a, b, c, d, e);
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the Opened event.
+        public void Opened()
+        {
+            if (m_OpenedDelegate != null)
+            {
+                m_OpenedDelegate();
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the About event.
+        public void About()
+        {
+            if (m_AboutDelegate != null)
+            {
+                m_AboutDelegate();
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the RequireDockBar event.
+        //
+        // Parameters:
+        //   a:
+        //     The value of the unsigned short parameter of the RequireDockBar event.
+        public void RequireDockBar(short a)
+        {
+            // The value arrives as a signed short, so a value above 32767 shows up as a negative
+            // number. For example, 40000 becomes -25536.
+            if (m_RequireDockBarDelegate != null)
+            {
+                m_RequireDockBarDelegate(a);
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the Exit event.
+        public void Exit()
+        {
+            if (m_ExitDelegate != null)
+            {
+                m_ExitDelegate();
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the SaveAs event.
+        //
+        // Parameters:
+        //   a:
+        //     The value of the BSTR parameter of the SaveAs event.
+        //
+        //   b:
+        //     The value of the VARIANT_BOOL parameter of the SaveAs event.
+        public void SaveAs(string a, bool b)
+        {
+            if (m_SaveAsDelegate != null)
+            {
+                m_SaveAsDelegate(a, b);
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the Save event.
+        public void Save()
+        {
+            if (m_SaveDelegate != null)
+            {
+                m_SaveDelegate();
+                return;
+            }
+
+        }
+        //
+        // Summary:
+        //     Raises the Open event.
+        //
+        // Parameters:
+        //   a:
+        //     The value of the BSTR parameter of the Open event.
+        //
+        //   b:
+        //     The value of the VARIANT_BOOL parameter of the Open event.
+        public void Open(string a, bool b)
+        {
+            if (m_OpenDelegate != null)
+            {
+                m_OpenDelegate(a, b);
+                return;
+            }
+
+        }
+
+        /// <summary>
+        /// Every field starts null or 0, so until a handler is stored, each event method returns
+        /// without doing anything.
+        /// </summary>
+        internal _DSessionEvents_SinkHelper()
+        {
+            m_dwCookie = (0);
+            m_RequestLockSizeDelegate = (null);
+            m_RequestEnableDelegate = (null);
+            m_RequestAlwaysOnTopDelegate = (null);
+            m_ShowStatusBarDelegate = (null);
+            m_AnotherDelegate = (null);
+            m_CaptionChangedDelegate = (null);
+            m_RequestResizeDelegate = (null);
+            m_OpenedDelegate = (null);
+            m_AboutDelegate = (null);
+            m_RequireDockBarDelegate = (null);
+            m_ExitDelegate = (null);
+            m_SaveAsDelegate = (null);
+            m_SaveDelegate = (null);
+            m_OpenDelegate = (null);
+        }
+    }
+
+    // Summary:
+    //     Provides the type for the sink helper for the thread-safe events defined in the
+    //     IDataWatchEvents interface.
+    [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
+    public sealed class IDataWatchEvents_SinkHelper : IDataWatchEvents
+    {
+        /// <summary>
+        /// The single handler for Found. It starts null, and while it stays null the Found events
+        /// are dropped.
+        /// </summary>
+        public IDataWatchEvents_FoundEventHandler m_FoundDelegate;
+        public int m_dwCookie;
+
+
+        // Summary:
+        //     Raises the Found event.
+        public void Found()
+        {
+            if (m_FoundDelegate != null)
+            {
+                m_FoundDelegate();
+                return;
+            }
+
+        }
+
+        internal IDataWatchEvents_SinkHelper()
+        {
+            // The token starts at 0, the same as in the session sink, so a value other than 0 is
+            // what shows a connection was recorded.
+            m_dwCookie = (0);
+            m_FoundDelegate = (null);
+        }
+    }
+
+}

@@ -1,0 +1,11 @@
+using System.Runtime.InteropServices;
+
+namespace WSESSIONLib
+{
+	/// <summary>
+	/// Delegate for the About notification, DispId 6 on the event interface.
+	/// </summary>
+	[ComVisible(false)]
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	public delegate void _DSessionEvents_AboutEventHandler();
+}

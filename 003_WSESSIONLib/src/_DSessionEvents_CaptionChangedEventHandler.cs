@@ -1,0 +1,11 @@
+using System.Runtime.InteropServices;
+
+namespace WSESSIONLib
+{
+	/// <summary>
+	/// Raised with no arguments; read the new caption from the control.
+	/// </summary>
+	[ComVisible(false)]
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	public delegate void _DSessionEvents_CaptionChangedEventHandler();
+}

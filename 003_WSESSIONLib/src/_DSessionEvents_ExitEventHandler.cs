@@ -1,0 +1,11 @@
+using System.Runtime.InteropServices;
+
+namespace WSESSIONLib
+{
+	/// <summary>
+	/// Delegate for the Exit notification, DispId 4.
+	/// </summary>
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	[ComVisible(false)]
+	public delegate void _DSessionEvents_ExitEventHandler();
+}

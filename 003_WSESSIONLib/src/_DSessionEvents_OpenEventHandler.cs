@@ -1,0 +1,11 @@
+using System.Runtime.InteropServices;
+
+namespace WSESSIONLib
+{
+	/// <summary>
+	/// Filename arrives as a BSTR; ShowPrompt tells whether the user should be asked.
+	/// </summary>
+	[ComVisible(false)]
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	public delegate void _DSessionEvents_OpenEventHandler([MarshalAs(UnmanagedType.BStr)] string Filename, bool ShowPrompt);
+}

@@ -1,0 +1,11 @@
+using System.Runtime.InteropServices;
+
+namespace WSESSIONLib
+{
+	/// <summary>
+	/// Carries the same arguments as Open and Another.
+	/// </summary>
+	[ComVisible(false)]
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	public delegate void _DSessionEvents_SaveAsEventHandler([MarshalAs(UnmanagedType.BStr)] string Filename, bool ShowPrompt);
+}

@@ -1,0 +1,11 @@
+using System.Runtime.InteropServices;
+
+namespace WSESSIONLib
+{
+	/// <summary>
+	/// Delegate for the Save notification, with no arguments, DispId 2.
+	/// </summary>
+	[TypeLibType(TypeLibTypeFlags.FHidden)]
+	[ComVisible(false)]
+	public delegate void _DSessionEvents_SaveEventHandler();
+}

@@ -1,0 +1,12 @@
+namespace WSESSIONLib
+{
+	/// <summary>
+	/// Numbered in order from 0 to 2.
+	/// </summary>
+	public enum wSelectionFormatEnum
+	{
+		wSelectionFormatText,
+		wSelectionFormatTable,
+		wSelectionFormatBitmap
+	}
+}

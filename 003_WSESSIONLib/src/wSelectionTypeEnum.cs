@@ -1,0 +1,11 @@
+namespace WSESSIONLib
+{
+	/// <summary>
+	/// Lines is 0 and Block is 1.
+	/// </summary>
+	public enum wSelectionTypeEnum
+	{
+		wSelectionTypeLines,
+		wSelectionTypeBlock
+	}
+}
