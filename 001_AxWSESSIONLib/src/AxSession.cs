@@ -1058,6 +1058,26 @@ namespace AxWSESSIONLib
         }
         
         /// <summary>
+        /// Where AxHost can't host the control (off Windows it throws NotSupportedException), the
+        /// stand-in session from stubs/ is attached as ocx, once, and the control stays windowless.
+        /// </summary>
+        protected override void CreateHandle()
+        {
+            try
+            {
+                base.CreateHandle();
+            }
+            catch (System.NotSupportedException )
+            {
+                if ((ocx == null))
+                {
+                    this.ocx = new WSESSIONStub.Session();
+                    this.CreateSink();
+                }
+            }
+        }
+        
+        /// <summary>
         /// Connects the component's notification interface to a multicaster that routes each
         /// notification back to this control. It passes this.ocx, so it depends on AttachInterfaces
         /// having set ocx first. If the connection cannot be made, the exception is caught and no

@@ -117,14 +117,40 @@ namespace WSESSIONLib {
             }
         }
         
+        event IDataWatchEvents_FoundEventHandler IDataWatchEvents_Event.Found {
+            add { this.add_Found(value); }
+            remove { this.remove_Found(value); }
+        }
+        
         public IDataWatchEvents_EventProvider(object container) {
             // The cast fails for an object that is not a connection point container. Nothing is
             // advised until the first handler is added.
             m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
         }
         
+        /// <summary>
+        /// Disconnects every sink still advised and releases the connection point, so the
+        /// component holds no sink of this provider once it is disposed.
+        /// </summary>
+        private void Cleanup() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint != null)) {
+                    foreach (IDataWatchEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
+                        m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
         public void Dispose() {
-            this.Finalize();
+            this.Cleanup();
             System.GC.SuppressFinalize(this);
         }
     }
@@ -223,12 +249,34 @@ namespace WSESSIONLib {
             }
         }
         
+        event ICaptureEvents_FullEventHandler ICaptureEvents_Event.Full {
+            add { this.add_Full(value); }
+            remove { this.remove_Full(value); }
+        }
+        
         public ICaptureEvents_EventProvider(object container) {
             m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
         }
         
+        private void Cleanup() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint != null)) {
+                    foreach (ICaptureEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
+                        m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
         public void Dispose() {
-            this.Finalize();
+            this.Cleanup();
             System.GC.SuppressFinalize(this);
         }
     }
@@ -326,12 +374,34 @@ namespace WSESSIONLib {
             }
         }
         
+        event ITriggerEvents_ChangeEventHandler ITriggerEvents_Event.Change {
+            add { this.add_Change(value); }
+            remove { this.remove_Change(value); }
+        }
+        
         public ITriggerEvents_EventProvider(object container) {
             m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
         }
         
+        private void Cleanup() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint != null)) {
+                    foreach (ITriggerEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
+                        m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
         public void Dispose() {
-            this.Finalize();
+            this.Cleanup();
             System.GC.SuppressFinalize(this);
         }
     }
@@ -484,12 +554,39 @@ namespace WSESSIONLib {
             }
         }
         
+        event IHotSpotEvents_DblClickEventHandler IHotSpotEvents_Event.DblClick {
+            add { this.add_DblClick(value); }
+            remove { this.remove_DblClick(value); }
+        }
+        
+        event IHotSpotEvents_ClickEventHandler IHotSpotEvents_Event.Click {
+            add { this.add_Click(value); }
+            remove { this.remove_Click(value); }
+        }
+        
         public IHotSpotEvents_EventProvider(object container) {
             m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
         }
         
+        private void Cleanup() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint != null)) {
+                    foreach (IHotSpotEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
+                        m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
         public void Dispose() {
-            this.Finalize();
+            this.Cleanup();
             System.GC.SuppressFinalize(this);
         }
     }
@@ -587,12 +684,34 @@ namespace WSESSIONLib {
             }
         }
         
+        event _DDockBarEvents_HeightChangedEventHandler _DDockBarEvents_Event.HeightChanged {
+            add { this.add_HeightChanged(value); }
+            remove { this.remove_HeightChanged(value); }
+        }
+        
         public _DDockBarEvents_EventProvider(object container) {
             m_ConnectionPointContainer = ((System.Runtime.InteropServices.UCOMIConnectionPointContainer)(container));
         }
         
+        private void Cleanup() {
+            System.Threading.Monitor.Enter(this);
+            try {
+                if ((m_ConnectionPoint != null)) {
+                    foreach (_DDockBarEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
+                        m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
+            finally {
+                System.Threading.Monitor.Exit(this);
+            }
+        }
+        
         public void Dispose() {
-            this.Finalize();
+            this.Cleanup();
             System.GC.SuppressFinalize(this);
         }
     }

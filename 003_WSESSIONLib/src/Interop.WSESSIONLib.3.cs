@@ -201,5 +201,6 @@ namespace WSESSIONLib
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         [DispId(13)]
         public virtual extern void Clear();
+        public virtual extern event ICaptureEvents_FullEventHandler Full;
     }
 }

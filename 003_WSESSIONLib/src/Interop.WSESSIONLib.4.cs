@@ -130,7 +130,7 @@ namespace WSESSIONLib
         [DispId(-552)]
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         public virtual extern void AboutBox();
-        
+        public virtual extern event _DDockBarEvents_HeightChangedEventHandler HeightChanged;
     }
 
     /// <summary>
@@ -249,7 +249,6 @@ namespace WSESSIONLib
     /// Event delegates match their source methods, which take no arguments. A handler gets no data
     /// and must query the component for state.
     /// </summary>
-    [TypeLibType(0x10)]
     [ComVisible(false)]
     public delegate void ICaptureEvents_FullEventHandler();
 
@@ -268,7 +267,6 @@ namespace WSESSIONLib
     }
 
     [ComVisible(false)]
-    [TypeLibType(0x10)]
     public delegate void IDataWatchEvents_FoundEventHandler();
 
     [InterfaceType(2)]
@@ -308,12 +306,10 @@ namespace WSESSIONLib
         void DblClick();
     }
 
-    [TypeLibType(0x10)]
     [ComVisible(false)]
     public delegate void IHotSpotEvents_ClickEventHandler();
 
     [ComVisible(false)]
-    [TypeLibType(0x10)]
     public delegate void IHotSpotEvents_DblClickEventHandler();
 
     /// <summary>
@@ -376,7 +372,6 @@ namespace WSESSIONLib
     }
 
     [ComVisible(false)]
-    [TypeLibType(0x10)]
     public delegate void ITriggerEvents_ChangeEventHandler();
 
     /// <summary>

@@ -133,6 +133,63 @@ namespace WSESSIONLib
     public class SessionClass : _DSession, Session, _DSessionEvents_Event
     {
         
+        [System.Runtime.InteropServices.DispIdAttribute(9)]
+        public virtual extern object Selection { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(10)]
+        public virtual extern object Window { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(1)]
+        public virtual extern int WLeft { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(2)]
+        public virtual extern int WTop { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(3)]
+        public virtual extern int WWidth { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(4)]
+        public virtual extern int WHeight { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(5)]
+        public virtual extern short WState { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(11)]
+        public virtual extern int Id { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(12)]
+        public virtual extern string Name { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(13)]
+        public virtual extern short Busy { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(6)]
+        public virtual extern string AppName { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(7)]
+        public virtual extern string AppTitle { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(8)]
+        public virtual extern string FullName { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(-515)]
+        public virtual extern int hWnd { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(14)]
+        public virtual extern object Triggers { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(15)]
+        public virtual extern object HotSpots { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(16)]
+        public virtual extern string Version { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(17)]
+        public virtual extern string SettingsDialog { get; set; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(18)]
+        public virtual extern object CommandBars { get; set; }
+
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(19)]
         public virtual extern void Copy();
@@ -295,6 +352,17 @@ namespace WSESSIONLib
         [System.Runtime.InteropServices.DispIdAttribute(46)]
         public virtual extern int InvokeDialog([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct)] object Dialog);
 
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.InteropServices.DispIdAttribute(47)]
+        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        public virtual extern string get_Setting([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name);
+
+        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+        [System.Runtime.InteropServices.DispIdAttribute(47)]
+        [System.Runtime.CompilerServices.SpecialName()]
+        public virtual extern void set_Setting([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string p1);
+
         /// <summary>
         /// The getter and set_Variable below share DispId 48 because they are the get and put
         /// halves of one indexed property, Variable[Name]. Their DispIds must stay equal.
@@ -366,7 +434,6 @@ namespace WSESSIONLib
     /// handler takes no arguments, so it has to query the bar for the new height itself.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(16)))]
     public delegate void _DDockBarEvents_HeightChangedEventHandler();
     
     /// <summary>

@@ -14,6 +14,63 @@ namespace WSESSIONLib
 	[ComImport]
 	public interface _DSession
 	{
+		[DispId(9)]
+		object Selection { get; set; }
+
+		[DispId(10)]
+		object Window { get; set; }
+
+		[DispId(1)]
+		int WLeft { get; set; }
+
+		[DispId(2)]
+		int WTop { get; set; }
+
+		[DispId(3)]
+		int WWidth { get; set; }
+
+		[DispId(4)]
+		int WHeight { get; set; }
+
+		[DispId(5)]
+		short WState { get; set; }
+
+		[DispId(11)]
+		int Id { get; set; }
+
+		[DispId(12)]
+		string Name { get; set; }
+
+		[DispId(13)]
+		short Busy { get; set; }
+
+		[DispId(6)]
+		string AppName { get; set; }
+
+		[DispId(7)]
+		string AppTitle { get; set; }
+
+		[DispId(8)]
+		string FullName { get; set; }
+
+		[DispId(-515)]
+		int hWnd { get; set; }
+
+		[DispId(14)]
+		object Triggers { get; set; }
+
+		[DispId(15)]
+		object HotSpots { get; set; }
+
+		[DispId(16)]
+		string Version { get; set; }
+
+		[DispId(17)]
+		string SettingsDialog { get; set; }
+
+		[DispId(18)]
+		object CommandBars { get; set; }
+
 		[DispId(19)]
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
 		void Copy();
@@ -141,6 +198,20 @@ namespace WSESSIONLib
 
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall), DispId(46)]
 		int InvokeDialog([In][MarshalAs(UnmanagedType.Struct)] object Dialog);
+
+		/// <summary>
+		/// The named Setting property, shaped like Variable: both halves share DispId 47.
+		/// </summary>
+		[SpecialName]
+		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+		[DispId(47)]
+		[return: MarshalAs(UnmanagedType.BStr)]
+		string get_Setting([In][MarshalAs(UnmanagedType.BStr)] string Name);
+
+		[SpecialName]
+		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+		[DispId(47)]
+		void set_Setting([In][MarshalAs(UnmanagedType.BStr)] string Name, [In][MarshalAs(UnmanagedType.BStr)] string p1);
 
 		/// <summary>
 		/// The getter and setter share DispId 48, forming one indexed property keyed by Name; they

@@ -6,6 +6,5 @@ namespace WSESSIONLib
 	/// Delegate for the About notification, DispId 6 on the event interface.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void _DSessionEvents_AboutEventHandler();
 }

@@ -6,6 +6,5 @@ namespace WSESSIONLib
 	/// Raised with no arguments; read the new caption from the control.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void _DSessionEvents_CaptionChangedEventHandler();
 }

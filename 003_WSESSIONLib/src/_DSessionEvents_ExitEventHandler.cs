@@ -5,7 +5,6 @@ namespace WSESSIONLib
 	/// <summary>
 	/// Delegate for the Exit notification, DispId 4.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void _DSessionEvents_ExitEventHandler();
 }

@@ -6,6 +6,5 @@ namespace WSESSIONLib
 	/// Filename arrives as a BSTR; ShowPrompt tells whether the user should be asked.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void _DSessionEvents_OpenEventHandler([MarshalAs(UnmanagedType.BStr)] string Filename, bool ShowPrompt);
 }

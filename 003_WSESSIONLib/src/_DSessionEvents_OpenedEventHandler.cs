@@ -6,6 +6,5 @@ namespace WSESSIONLib
 	/// Raised after an open has finished, unlike Open, which carries the file name.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void _DSessionEvents_OpenedEventHandler();
 }

@@ -6,7 +6,6 @@ namespace WSESSIONLib
 	/// Changed is by reference, so the handler reports back whether the window's top-most state was
 	/// actually changed.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void _DSessionEvents_RequestAlwaysOnTopEventHandler(bool OnTop, ref bool Changed);
 }

@@ -6,6 +6,5 @@ namespace WSESSIONLib
 	/// The where value has the same short type as the one AttachDockBar takes.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void _DSessionEvents_RequireDockBarEventHandler(short where);
 }

@@ -6,6 +6,5 @@ namespace WSESSIONLib
 	/// Carries the same arguments as Open and Another.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void _DSessionEvents_SaveAsEventHandler([MarshalAs(UnmanagedType.BStr)] string Filename, bool ShowPrompt);
 }

@@ -5,7 +5,6 @@ namespace WSESSIONLib
 	/// <summary>
 	/// Delegate for the Save notification, with no arguments, DispId 2.
 	/// </summary>
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	[ComVisible(false)]
 	public delegate void _DSessionEvents_SaveEventHandler();
 }

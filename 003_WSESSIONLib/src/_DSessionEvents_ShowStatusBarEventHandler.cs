@@ -6,6 +6,5 @@ namespace WSESSIONLib
 	/// show is by reference, so the handler's answer is sent back to the component.
 	/// </summary>
 	[ComVisible(false)]
-	[TypeLibType(TypeLibTypeFlags.FHidden)]
 	public delegate void _DSessionEvents_ShowStatusBarEventHandler(ref bool show);
 }
