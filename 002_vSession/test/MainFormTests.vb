@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Each job of vSession as a user runs it: through MainForm as the program joins it, with the real
 ''' AxSession and, under it, the stand-in session control. A modal dialog or message box is read
