@@ -33,6 +33,7 @@ Public Class MainFormTests
         Main.RunCommandButton.PerformClick()
         ClickModal(Main.ShowTopLine, Sub(box)
                                          title = box.Text
+                                         ' Mono's message box draws its text itself and keeps it in this field.
                                          message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
                                          box.Close()
                                      End Sub)
