@@ -1060,6 +1060,8 @@ namespace AxWSESSIONLib
         /// <summary>
         /// Where AxHost can't host the control (off Windows it throws NotSupportedException), the
         /// stand-in session from stubs/ is attached as ocx, once, and the control stays windowless.
+        /// CreateSink is not called there: its ConnectionPointCookie can't connect off Windows, and
+        /// the half-made cookie's finalizer throws again at the next collection, ending the process.
         /// </summary>
         protected override void CreateHandle()
         {
@@ -1072,7 +1074,6 @@ namespace AxWSESSIONLib
                 if ((ocx == null))
                 {
                     this.ocx = new WSESSIONStub.Session();
-                    this.CreateSink();
                 }
             }
         }

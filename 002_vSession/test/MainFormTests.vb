@@ -20,6 +20,17 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub StartOpensTheWindowWithTheSessionAttached()
+        ' The program as the README starts it (from the build folder: xunit's shadow copy lacks its
+        ' dependencies), collecting every thousand allocations: a finalizer that throws ends it. This
+        ' test host's legacy exception policy would swallow that throw in here.
+        Dim start As New ProcessStartInfo("mono", """" & New Uri(GetType(MainForm).Assembly.CodeBase).LocalPath & """") With {.UseShellExecute = False}
+        start.EnvironmentVariables("MONO_GC_DEBUG") = "collect-before-allocs=1000"
+        Using program As Process = Process.Start(start)
+            Dim ended As Boolean = program.WaitForExit(3000)
+            If Not ended Then program.Kill()
+            Assert.False(ended)
+        End Using
+
         Assert.True(Main.Visible)
         Assert.Equal("vSession", Main.Text)
         Assert.IsAssignableFrom(Of WSESSIONLib.AutoWindow)(Main.wSession.Window)
