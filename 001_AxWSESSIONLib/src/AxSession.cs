@@ -1079,6 +1079,19 @@ namespace AxWSESSIONLib
         }
         
         /// <summary>
+        /// The stand-in has no mnemonics, and under Mono AxHost's own ProcessMnemonic only throws;
+        /// every character the form handles itself asks each control, this one too.
+        /// </summary>
+        protected override bool ProcessMnemonic(char charCode)
+        {
+            if ((ocx is WSESSIONStub.Session))
+            {
+                return false;
+            }
+            return base.ProcessMnemonic(charCode);
+        }
+        
+        /// <summary>
         /// Connects the component's notification interface to a multicaster that routes each
         /// notification back to this control. It passes this.ocx, so it depends on AttachInterfaces
         /// having set ocx first. If the connection cannot be made, the exception is caught and no

@@ -120,6 +120,15 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub AKeyThatTheFormHandlesItselfLeavesTheProgramRunning()
+        ' Escape as the message loop hands it on: the form asks every control, the session too, for
+        ' a mnemonic.
+        Dim escape As Message = Message.Create(Main.Handle, &H102, New IntPtr(27), IntPtr.Zero)
+
+        Assert.False(Main.PreProcessMessage(escape))
+    End Sub
+
+    <Fact>
     Public Sub CloseClosesTheWindow()
         Main.CloseButton.PerformClick()
 
