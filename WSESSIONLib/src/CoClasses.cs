@@ -1,54 +1,196 @@
 namespace WSESSIONLib
 {
+    using System;
+    using System.Collections;
+    using System.Runtime.CompilerServices;
     using System.Runtime.InteropServices;
+    using System.Runtime.InteropServices.CustomMarshalers;
+
+    [ComImport, ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("2336DDC4-8DCF-11D1-8E7B-00A024E1383C")]
+    public class AutoWindowClass : IAutoWindow, AutoWindow
+    {
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(12)]
+        public virtual extern void DisplayText([MarshalAs(UnmanagedType.BStr)] string Text);
+        /// <summary>
+        /// Word and text getters take VARIANT arguments, so callers may pass boxed numbers or
+        /// Type.Missing for parameters they omit.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [SpecialName]
+        [DispId(0x12)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        public virtual extern string get_Word([MarshalAs(UnmanagedType.Struct)] object Left, [MarshalAs(UnmanagedType.Struct)] object Top, [MarshalAs(UnmanagedType.Struct)] object Options, [MarshalAs(UnmanagedType.Struct)] object Delimiter, [MarshalAs(UnmanagedType.Struct)] object Page);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [SpecialName]
+        [DispId(0x13)]
+        [return: MarshalAs(UnmanagedType.Struct)]
+        public virtual extern object get_Attributes(int Type, [MarshalAs(UnmanagedType.Struct)] object Left, [MarshalAs(UnmanagedType.Struct)] object Top, [MarshalAs(UnmanagedType.Struct)] object Right, [MarshalAs(UnmanagedType.Struct)] object Bottom, [MarshalAs(UnmanagedType.Struct)] object Layout, [MarshalAs(UnmanagedType.Struct)] object StartPage, [MarshalAs(UnmanagedType.Struct)] object EndPage);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [SpecialName]
+        [DispId(20)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        public virtual extern string get_Text([MarshalAs(UnmanagedType.Struct)] object Left, [MarshalAs(UnmanagedType.Struct)] object Top, [MarshalAs(UnmanagedType.Struct)] object Right, [MarshalAs(UnmanagedType.Struct)] object Bottom, [MarshalAs(UnmanagedType.Struct)] object Layout, [MarshalAs(UnmanagedType.Struct)] object Format, [MarshalAs(UnmanagedType.Struct)] object StartPage, [MarshalAs(UnmanagedType.Struct)] object EndPage);
+        /// <summary>
+        /// DispId 0 makes this the default member, so late-bound callers that read the object
+        /// itself reach this text getter.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [SpecialName]
+        [DispId(0)]
+        [return: MarshalAs(UnmanagedType.BStr)]
+        public virtual extern string get__Text([MarshalAs(UnmanagedType.Struct)] object Left, [MarshalAs(UnmanagedType.Struct)] object Top, [MarshalAs(UnmanagedType.Struct)] object Right, [MarshalAs(UnmanagedType.Struct)] object Bottom, [MarshalAs(UnmanagedType.Struct)] object Layout, [MarshalAs(UnmanagedType.Struct)] object Format, [MarshalAs(UnmanagedType.Struct)] object StartPage, [MarshalAs(UnmanagedType.Struct)] object EndPage);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [SpecialName]
+        [DispId(0x15)]
+        public virtual extern int get_Attribute(int Type, [MarshalAs(UnmanagedType.Struct)] object Left, [MarshalAs(UnmanagedType.Struct)] object Top, [MarshalAs(UnmanagedType.Struct)] object Page);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(13)]
+        public virtual extern void DisplayAttribute(int Type, int Attribute);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [SpecialName]
+        [DispId(0x16)]
+        public virtual extern int get_MousePosition(short Parameter);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(14)]
+        public virtual extern void MoveCaret(int Column, int Row);
+        /// <summary>
+        /// Returns an IDispatch for the given rectangle, so the result must be cast or used
+        /// late-bound.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(15)]
+        [return: MarshalAs(UnmanagedType.IDispatch)]
+        public virtual extern object DisplayArea(int Left, int Top, int Right, int Bottom);
+        /// <summary>
+        /// Param1 and Param2 are optional VARIANTs; leave them out to send only the command name.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(0x10)]
+        public virtual extern bool DisplayCommand([MarshalAs(UnmanagedType.Struct)] object Name, [MarshalAs(UnmanagedType.Struct), Optional] object Param1, [MarshalAs(UnmanagedType.Struct), Optional] object Param2);
+    }
+
+    [ClassInterface(ClassInterfaceType.None), TypeLibType(TypeLibTypeFlags.FCanCreate), Guid("87012475-ED86-11D2-8947-00104BB0B2A0"), ComSourceInterfaces("WSESSIONLib.ICaptureEvents\0\0"), ComImport]
+    public class CaptureClass : ICapture, Capture, ICaptureEvents_Event
+    {
+        /// <summary>
+        /// Returns whether capturing began; callers should check it before relying on recorded
+        /// output.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(8)]
+        public virtual extern bool Start();
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(9)]
+        public virtual extern void Stop();
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(10)]
+        public virtual extern void Pause();
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(11)]
+        public virtual extern void Continue();
+        /// <summary>
+        /// Returns whether the text was added to the capture buffer, so a false result means the
+        /// text was not recorded.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(12)]
+        public virtual extern bool AppendText([MarshalAs(UnmanagedType.BStr)] string Text);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(13)]
+        public virtual extern void Clear();
+        public virtual extern event ICaptureEvents_FullEventHandler Full;
+    }
 
     /// <summary>
-    /// Dispatch-only interface (flag 4096). Every call goes through IDispatch::Invoke by DispId, so
-    /// each DispId must match the component's type library. The declaration order of members has no
-    /// effect on binding.
+    /// Coclass for a display area. Its DispIds must stay the same as the IDisplayArea members it
+    /// implements. Calls are bound by those ids, not by where a method sits in the class.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(4096)))]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(2)]
-    [System.Runtime.InteropServices.GuidAttribute("CEB551F8-6830-11D2-A556-00600870FC28")]
-    [System.Runtime.InteropServices.ComImport()]
-    public interface ITriggers
+    [ComImport()]
+    [Guid("C97F14D4-F23D-11D2-894C-00104BB0B2A0")]
+    [TypeLibType(2)]
+    [ClassInterface((short) 0)]
+    public class DisplayAreaClass : IDisplayArea, DisplayArea
     {
-        
-        /// <summary>
-        /// DispId 0 is DISPID_VALUE, which makes this the collection's default member, so script
-        /// clients can index the collection directly. The Index is passed as a VARIANT, so either a
-        /// number or a name can be given.
-        /// </summary>
-        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.DispIdAttribute(0)]
-        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch)]
-        [System.Runtime.CompilerServices.SpecialName()]
-        object get__Item([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct)] object Index);
-        
-        /// <summary>
-        /// Only Pattern is required. Each optional VARIANT can be given
-        /// System.Reflection.Missing.Value, which marshals as an omitted argument and leaves the
-        /// component's own default in place. The result is a late-bound IDispatch object, so cast
-        /// it or call it through reflection.
-        /// </summary>
-        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.DispIdAttribute(2)]
-        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch)]
-        object Add([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Pattern, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Type, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Left, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Top, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Right, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Bottom);
-        
-        /// <summary>
-        /// DispId -4 is DISPID_NEWENUM. The custom marshaler wraps the returned IEnumVARIANT as an
-        /// IEnumerator so foreach works. The marshaler's assembly reference is bound to the exact
-        /// framework version named in MarshalType, so running against another runtime needs that
-        /// assembly to resolve.
-        /// </summary>
-        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((System.Int16)(1)))]
-        [System.Runtime.InteropServices.DispIdAttribute(-4)]
-        [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
-        System.Collections.IEnumerator GetEnumerator();
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(8)]
+        public virtual extern void Box([In] short Style);
+        [DispId(9)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void CharacterFill([In, MarshalAs(UnmanagedType.BStr)] string Character);
+        [DispId(10)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void AttributeFill([In] short Type, [In] short Attribute);
+        [DispId(11)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void Inflate([In] int x, [In] int y);
     }
-    
+
+    /// <summary>
+    /// The source interface list is a null-separated string that ends with two nulls. Adding an
+    /// entry must keep that terminator.
+    /// </summary>
+    [ComSourceInterfaces("WSESSIONLib._DDockBarEvents\0\0")]
+    [ClassInterface((short) 0)]
+    [Guid("8FFB8CE9-6C86-11D1-AB39-00A024709830")]
+    [TypeLibType(0x22)]
+    [ComImport()]
+    public class DockBarClass : _DDockBar, DockBar, _DDockBarEvents_Event
+    {
+        /// <summary>
+        /// -552 is the standard DispId for a control's About box.
+        /// </summary>
+        [DispId(-552)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void AboutBox();
+        public virtual extern event _DDockBarEvents_HeightChangedEventHandler HeightChanged;
+    }
+
+    /// <summary>
+    /// Coclass for the hot-spot collection. IEnumerable lets C# foreach work through the enumerator
+    /// bridge on GetEnumerator.
+    /// </summary>
+    [ComImport()]
+    [Guid("BD601D06-9304-11D1-8E7B-00A024E1383C")]
+    [TypeLibType(2)]
+    [ClassInterface((short) 0)]
+    public class HotSpotsClass : IHotSpots, HotSpots, IEnumerable
+    {
+        /// <summary>
+        /// The optional VARIANT arguments can be left out. Interop then passes a missing-argument
+        /// VARIANT, so the component picks the style and colours.
+        /// </summary>
+        [DispId(6)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [return: MarshalAs(UnmanagedType.IDispatch)]
+        public virtual extern object Add([In] int Left, [In] int Top, [In] int Right, [In] int Bottom, [MarshalAs(UnmanagedType.Struct), Optional] [In] object Style, [Optional, MarshalAs(UnmanagedType.Struct)] [In] object ForeColor, [MarshalAs(UnmanagedType.Struct), Optional] [In] object BackColor);
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [DispId(7)]
+        public virtual extern void Remove([In] short Index);
+        [DispId(8)]
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        public virtual extern void RemoveAll();
+        /// <summary>
+        /// DispId 0 makes this the default member, so late-bound callers can index the collection
+        /// directly. Index is a VARIANT, so the type of key it accepts is up to the component.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [SpecialName]
+        [DispId(0)]
+        [return: MarshalAs(UnmanagedType.IDispatch)]
+        public virtual extern object get__Item([In, MarshalAs(UnmanagedType.Struct)] object Index);
+        /// <summary>
+        /// DispId -4 is the standard new-enum id, and the flag hides it from browsers. The custom
+        /// marshaler wraps the returned IEnumVARIANT as an IEnumerator, so changing the marshaler
+        /// breaks foreach.
+        /// </summary>
+        [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
+        [TypeLibFunc(1)]
+        [DispId(-4)]
+        [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalTypeRef=typeof(EnumeratorToEnumVariantMarshaler))]
+        public virtual extern IEnumerator GetEnumerator();
+    }
+
     /// <summary>
     /// Creatable coclass (flag 2). Constructing it with new creates the COM object by this CLSID,
     /// and every extern member is implemented by that object rather than in managed code.
@@ -427,51 +569,5 @@ namespace WSESSIONLib
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         public virtual extern System.Collections.IEnumerator GetEnumerator();
-    }
-    
-    /// <summary>
-    /// Hidden, non-COM-visible delegate used only by managed event wiring for HeightChanged. The
-    /// handler takes no arguments, so it has to query the bar for the new height itself.
-    /// </summary>
-    [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    public delegate void _DDockBarEvents_HeightChangedEventHandler();
-    
-    /// <summary>
-    /// Flags 4112 combine dispatchable with hidden. The bar's only declared dispatch member here is
-    /// AboutBox.
-    /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)4112)]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(2)]
-    [System.Runtime.InteropServices.GuidAttribute("8FFB8CE7-6C86-11D1-AB39-00A024709830")]
-    [System.Runtime.InteropServices.ComImport()]
-    public interface _DDockBar
-    {
-        
-        /// <summary>
-        /// DISPID_ABOUTBOX again, the standard member that shows the control's about dialog.
-        /// </summary>
-        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.DispIdAttribute(-552)]
-        void AboutBox();
-    }
-    
-    /// <summary>
-    /// Outgoing dispatch interface. A sink that receives these calls has to answer by DispId, so
-    /// HeightChanged must keep DispId 1.
-    /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)4096)]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(2)]
-    [System.Runtime.InteropServices.GuidAttribute("8FFB8CE8-6C86-11D1-AB39-00A024709830")]
-    [System.Runtime.InteropServices.ComImport()]
-    public interface _DDockBarEvents
-    {
-        
-        /// <summary>
-        /// Raised by the bar when its height changes, and it carries no data. A handler that throws
-        /// returns an error to the calling component rather than to managed code.
-        /// </summary>
-        [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.DispIdAttribute(1)]
-        void HeightChanged();
     }
 }

@@ -1,5 +1,6 @@
 namespace WSESSIONLib
 {
+    using System.Runtime.InteropServices;
 
 
     // Summary:
@@ -331,6 +332,110 @@ namespace WSESSIONLib
             // what shows a connection was recorded.
             m_dwCookie = (0);
             m_FoundDelegate = (null);
+        }
+    }
+
+    [ClassInterface(ClassInterfaceType.None)]
+    public sealed class ICaptureEvents_SinkHelper : ICaptureEvents
+    {
+        /// <summary>
+        /// Holds a single delegate, so the wiring code must combine handlers into it; while it is
+        /// null, Full does nothing.
+        /// </summary>
+        public ICaptureEvents_FullEventHandler m_FullDelegate;
+        /// <summary>
+        /// Cookie for the connection-point advise; it stays 0 until a connection is made and is
+        /// needed later to disconnect this sink.
+        /// </summary>
+        public int m_dwCookie;
+
+        internal ICaptureEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_FullDelegate = null;
+        }
+
+        public void Full()
+        {
+            // Firing with no subscriber is allowed, so the check keeps an event raised before any
+            // handler is attached from throwing.
+            if (this.m_FullDelegate != null)
+            {
+                this.m_FullDelegate();
+            }
+        }
+    }
+
+    [ClassInterface(ClassInterfaceType.None)]
+    public sealed class ITriggerEvents_SinkHelper : ITriggerEvents
+    {
+        public ITriggerEvents_ChangeEventHandler m_ChangeDelegate;
+        public int m_dwCookie;
+
+        internal ITriggerEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_ChangeDelegate = null;
+        }
+
+        public void Change()
+        {
+            if (this.m_ChangeDelegate != null)
+            {
+                this.m_ChangeDelegate();
+            }
+        }
+    }
+
+    [ClassInterface(ClassInterfaceType.None)]
+    public sealed class IHotSpotEvents_SinkHelper : IHotSpotEvents
+    {
+        public IHotSpotEvents_DblClickEventHandler m_DblClickDelegate;
+        public int m_dwCookie;
+        public IHotSpotEvents_ClickEventHandler m_ClickDelegate;
+
+        internal IHotSpotEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_DblClickDelegate = null;
+            this.m_ClickDelegate = null;
+        }
+
+        public void DblClick()
+        {
+            if (this.m_DblClickDelegate != null)
+            {
+                this.m_DblClickDelegate();
+            }
+        }
+
+        public void Click()
+        {
+            if (this.m_ClickDelegate != null)
+            {
+                this.m_ClickDelegate();
+            }
+        }
+    }
+
+    [ClassInterface(ClassInterfaceType.None)]
+    public sealed class _DDockBarEvents_SinkHelper : _DDockBarEvents
+    {
+        public _DDockBarEvents_HeightChangedEventHandler m_HeightChangedDelegate;
+        public int m_dwCookie;
+
+        internal _DDockBarEvents_SinkHelper()
+        {
+            this.m_dwCookie = 0;
+            this.m_HeightChangedDelegate = null;
+        }
+
+        public void HeightChanged()
+        {
+            if (this.m_HeightChangedDelegate != null)
+            {
+                this.m_HeightChangedDelegate();
+            }
         }
     }
 
