@@ -21,27 +21,7 @@ namespace WSESSIONLib {
         /// </summary>
         private void Init() {
             System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
-            System.Guid tempGUID;
-            // These sixteen bytes are the ID of the outgoing event interface to look up.
-            // Guid(byte[]) accepts only an array of exactly this length.
-            byte[] tempBytes = new byte[16];
-            tempBytes[0]= (byte)198;
-            tempBytes[1]= (byte)118;
-            tempBytes[2]= (byte)98;
-            tempBytes[3]= (byte)3;
-            tempBytes[4]= (byte)116;
-            tempBytes[5]= (byte)241;
-            tempBytes[6]= (byte)210;
-            tempBytes[7]= (byte)17;
-            tempBytes[8]= (byte)137;
-            tempBytes[9]= (byte)74;
-            tempBytes[10]= (byte)0;
-            tempBytes[11]= (byte)16;
-            tempBytes[12]= (byte)75;
-            tempBytes[13]= (byte)176;
-            tempBytes[14]= (byte)178;
-            tempBytes[15]= (byte)160;
-            tempGUID = new System.Guid(tempBytes);
+            System.Guid tempGUID = typeof(IDataWatchEvents).GUID;
             // If the container has no connection point for this ID, the call throws.
             // m_ConnectionPoint then stays null, so the next add retries Init.
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
@@ -169,27 +149,7 @@ namespace WSESSIONLib {
         
         private void Init() {
             System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
-            System.Guid tempGUID;
-            // Sixteen-byte ID of the capture event interface; it must match what the component
-            // exposes.
-            byte[] tempBytes = new byte[16];
-            tempBytes[0]= (byte)119;
-            tempBytes[1]= (byte)36;
-            tempBytes[2]= (byte)1;
-            tempBytes[3]= (byte)135;
-            tempBytes[4]= (byte)134;
-            tempBytes[5]= (byte)237;
-            tempBytes[6]= (byte)210;
-            tempBytes[7]= (byte)17;
-            tempBytes[8]= (byte)137;
-            tempBytes[9]= (byte)71;
-            tempBytes[10]= (byte)0;
-            tempBytes[11]= (byte)16;
-            tempBytes[12]= (byte)75;
-            tempBytes[13]= (byte)176;
-            tempBytes[14]= (byte)178;
-            tempBytes[15]= (byte)160;
-            tempGUID = new System.Guid(tempBytes);
+            System.Guid tempGUID = typeof(ICaptureEvents).GUID;
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
             m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -295,26 +255,7 @@ namespace WSESSIONLib {
         
         private void Init() {
             System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
-            System.Guid tempGUID;
-            // Sixteen-byte ID of the trigger event interface.
-            byte[] tempBytes = new byte[16];
-            tempBytes[0]= (byte)24;
-            tempBytes[1]= (byte)6;
-            tempBytes[2]= (byte)4;
-            tempBytes[3]= (byte)84;
-            tempBytes[4]= (byte)143;
-            tempBytes[5]= (byte)226;
-            tempBytes[6]= (byte)210;
-            tempBytes[7]= (byte)17;
-            tempBytes[8]= (byte)137;
-            tempBytes[9]= (byte)58;
-            tempBytes[10]= (byte)0;
-            tempBytes[11]= (byte)16;
-            tempBytes[12]= (byte)75;
-            tempBytes[13]= (byte)176;
-            tempBytes[14]= (byte)178;
-            tempBytes[15]= (byte)160;
-            tempGUID = new System.Guid(tempBytes);
+            System.Guid tempGUID = typeof(ITriggerEvents).GUID;
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
             m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -420,26 +361,8 @@ namespace WSESSIONLib {
         
         private void Init() {
             System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
-            System.Guid tempGUID;
-            // Sixteen-byte ID of the hotspot event interface, used for both click kinds.
-            byte[] tempBytes = new byte[16];
-            tempBytes[0]= (byte)103;
-            tempBytes[1]= (byte)197;
-            tempBytes[2]= (byte)117;
-            tempBytes[3]= (byte)131;
-            tempBytes[4]= (byte)72;
-            tempBytes[5]= (byte)231;
-            tempBytes[6]= (byte)210;
-            tempBytes[7]= (byte)17;
-            tempBytes[8]= (byte)137;
-            tempBytes[9]= (byte)66;
-            tempBytes[10]= (byte)0;
-            tempBytes[11]= (byte)16;
-            tempBytes[12]= (byte)75;
-            tempBytes[13]= (byte)176;
-            tempBytes[14]= (byte)178;
-            tempBytes[15]= (byte)160;
-            tempGUID = new System.Guid(tempBytes);
+            // One event interface serves both click kinds.
+            System.Guid tempGUID = typeof(IHotSpotEvents).GUID;
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
             m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
             m_aEventSinkHelpers = new System.Collections.ArrayList();
@@ -605,26 +528,7 @@ namespace WSESSIONLib {
         
         private void Init() {
             System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
-            System.Guid tempGUID;
-            // Sixteen-byte ID of the dock bar event interface.
-            byte[] tempBytes = new byte[16];
-            tempBytes[0]= (byte)232;
-            tempBytes[1]= (byte)140;
-            tempBytes[2]= (byte)251;
-            tempBytes[3]= (byte)143;
-            tempBytes[4]= (byte)134;
-            tempBytes[5]= (byte)108;
-            tempBytes[6]= (byte)209;
-            tempBytes[7]= (byte)17;
-            tempBytes[8]= (byte)171;
-            tempBytes[9]= (byte)57;
-            tempBytes[10]= (byte)0;
-            tempBytes[11]= (byte)160;
-            tempBytes[12]= (byte)36;
-            tempBytes[13]= (byte)112;
-            tempBytes[14]= (byte)152;
-            tempBytes[15]= (byte)48;
-            tempGUID = new System.Guid(tempBytes);
+            System.Guid tempGUID = typeof(_DDockBarEvents).GUID;
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
             m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
             m_aEventSinkHelpers = new System.Collections.ArrayList();
