@@ -25,7 +25,7 @@ namespace WSESSIONLib {
             // If the container has no connection point for this ID, the call throws.
             // m_ConnectionPoint then stays null, so the next add retries Init.
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_ConnectionPoint = tempConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -38,15 +38,13 @@ namespace WSESSIONLib {
                     this.Init();
                 }
                 IDataWatchEvents_SinkHelper tempSinkHelper = new IDataWatchEvents_SinkHelper();
-                int tempCookie = 0;
                 // Advise hands the sink to the component. The returned cookie is the only way to
                 // disconnect that sink later, so it is kept on the sink itself.
-                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
-                tempSinkHelper.m_dwCookie = tempCookie;
+                m_ConnectionPoint.Advise(tempSinkHelper, out tempSinkHelper.m_dwCookie);
                 tempSinkHelper.m_FoundDelegate = handler;
                 // Adding the same handler twice creates two sinks. The handler then runs twice per
                 // event and needs two removes.
-                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+                m_aEventSinkHelpers.Add(tempSinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -82,7 +80,7 @@ namespace WSESSIONLib {
                             }
                             // With no sinks left, the connection point is released and both fields
                             // are nulled, which sends the next add back through Init.
-                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                             m_ConnectionPoint = null;
                             m_aEventSinkHelpers = null;
                             break;
@@ -119,7 +117,7 @@ namespace WSESSIONLib {
                     foreach (IDataWatchEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
                         m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
                     }
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                     m_ConnectionPoint = null;
                     m_aEventSinkHelpers = null;
                 }
@@ -151,7 +149,7 @@ namespace WSESSIONLib {
             System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
             System.Guid tempGUID = typeof(ICaptureEvents).GUID;
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_ConnectionPoint = tempConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -162,11 +160,9 @@ namespace WSESSIONLib {
                     this.Init();
                 }
                 ICaptureEvents_SinkHelper tempSinkHelper = new ICaptureEvents_SinkHelper();
-                int tempCookie = 0;
-                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
-                tempSinkHelper.m_dwCookie = tempCookie;
+                m_ConnectionPoint.Advise(tempSinkHelper, out tempSinkHelper.m_dwCookie);
                 tempSinkHelper.m_FullDelegate = handler;
-                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+                m_aEventSinkHelpers.Add(tempSinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -194,7 +190,7 @@ namespace WSESSIONLib {
                             }
                             // The last handler is gone, so the connection point is released and
                             // the next add runs Init again.
-                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                             m_ConnectionPoint = null;
                             m_aEventSinkHelpers = null;
                             break;
@@ -225,7 +221,7 @@ namespace WSESSIONLib {
                     foreach (ICaptureEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
                         m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
                     }
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                     m_ConnectionPoint = null;
                     m_aEventSinkHelpers = null;
                 }
@@ -257,7 +253,7 @@ namespace WSESSIONLib {
             System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
             System.Guid tempGUID = typeof(ITriggerEvents).GUID;
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_ConnectionPoint = tempConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -268,11 +264,9 @@ namespace WSESSIONLib {
                     this.Init();
                 }
                 ITriggerEvents_SinkHelper tempSinkHelper = new ITriggerEvents_SinkHelper();
-                int tempCookie = 0;
-                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
-                tempSinkHelper.m_dwCookie = tempCookie;
+                m_ConnectionPoint.Advise(tempSinkHelper, out tempSinkHelper.m_dwCookie);
                 tempSinkHelper.m_ChangeDelegate = handler;
-                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+                m_aEventSinkHelpers.Add(tempSinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -300,7 +294,7 @@ namespace WSESSIONLib {
                             }
                             // The last handler is gone, so the connection point is released and
                             // the next add runs Init again.
-                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                             m_ConnectionPoint = null;
                             m_aEventSinkHelpers = null;
                             break;
@@ -331,7 +325,7 @@ namespace WSESSIONLib {
                     foreach (ITriggerEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
                         m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
                     }
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                     m_ConnectionPoint = null;
                     m_aEventSinkHelpers = null;
                 }
@@ -364,7 +358,7 @@ namespace WSESSIONLib {
             // One event interface serves both click kinds.
             System.Guid tempGUID = typeof(IHotSpotEvents).GUID;
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_ConnectionPoint = tempConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -375,11 +369,9 @@ namespace WSESSIONLib {
                     this.Init();
                 }
                 IHotSpotEvents_SinkHelper tempSinkHelper = new IHotSpotEvents_SinkHelper();
-                int tempCookie = 0;
-                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
-                tempSinkHelper.m_dwCookie = tempCookie;
+                m_ConnectionPoint.Advise(tempSinkHelper, out tempSinkHelper.m_dwCookie);
                 tempSinkHelper.m_DblClickDelegate = handler;
-                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+                m_aEventSinkHelpers.Add(tempSinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -408,7 +400,7 @@ namespace WSESSIONLib {
                             }
                             // This is reached only when the removed sink was the only one of
                             // either kind.
-                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                             m_ConnectionPoint = null;
                             m_aEventSinkHelpers = null;
                             break;
@@ -430,11 +422,9 @@ namespace WSESSIONLib {
                     this.Init();
                 }
                 IHotSpotEvents_SinkHelper tempSinkHelper = new IHotSpotEvents_SinkHelper();
-                int tempCookie = 0;
-                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
-                tempSinkHelper.m_dwCookie = tempCookie;
+                m_ConnectionPoint.Advise(tempSinkHelper, out tempSinkHelper.m_dwCookie);
                 tempSinkHelper.m_ClickDelegate = handler;
-                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+                m_aEventSinkHelpers.Add(tempSinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -462,7 +452,7 @@ namespace WSESSIONLib {
                                 break;
                             }
                             // This is reached only when no DblClick or Click sink remains.
-                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                             m_ConnectionPoint = null;
                             m_aEventSinkHelpers = null;
                             break;
@@ -498,7 +488,7 @@ namespace WSESSIONLib {
                     foreach (IHotSpotEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
                         m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
                     }
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                     m_ConnectionPoint = null;
                     m_aEventSinkHelpers = null;
                 }
@@ -530,7 +520,7 @@ namespace WSESSIONLib {
             System.Runtime.InteropServices.UCOMIConnectionPoint tempConnectionPoint = null;
             System.Guid tempGUID = typeof(_DDockBarEvents).GUID;
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGUID, out tempConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.UCOMIConnectionPoint)(tempConnectionPoint));
+            m_ConnectionPoint = tempConnectionPoint;
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         
@@ -541,11 +531,9 @@ namespace WSESSIONLib {
                     this.Init();
                 }
                 _DDockBarEvents_SinkHelper tempSinkHelper = new _DDockBarEvents_SinkHelper();
-                int tempCookie = 0;
-                m_ConnectionPoint.Advise(((object)(tempSinkHelper)), out tempCookie);
-                tempSinkHelper.m_dwCookie = tempCookie;
+                m_ConnectionPoint.Advise(tempSinkHelper, out tempSinkHelper.m_dwCookie);
                 tempSinkHelper.m_HeightChangedDelegate = handler;
-                m_aEventSinkHelpers.Add(((object)(tempSinkHelper)));
+                m_aEventSinkHelpers.Add(tempSinkHelper);
             }
             finally {
                 System.Threading.Monitor.Exit(this);
@@ -573,7 +561,7 @@ namespace WSESSIONLib {
                             }
                             // The last handler is gone, so the connection point is released and
                             // the next add runs Init again.
-                            System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                            System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                             m_ConnectionPoint = null;
                             m_aEventSinkHelpers = null;
                             break;
@@ -604,7 +592,7 @@ namespace WSESSIONLib {
                     foreach (_DDockBarEvents_SinkHelper tempSinkHelper in m_aEventSinkHelpers) {
                         m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
                     }
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(((object)(m_ConnectionPoint)));
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
                     m_ConnectionPoint = null;
                     m_aEventSinkHelpers = null;
                 }
