@@ -61,21 +61,21 @@ namespace WSESSIONLib {
                 }
                 // The count is read before any removal, so a value of 1 means the matching sink is
                 // the only one left.
-                int tempCounter = m_aEventSinkHelpers.Count;
-                int tempCounter2 = 0;
-                if ((0 < tempCounter)) {
+                int count = m_aEventSinkHelpers.Count;
+                int index = 0;
+                if ((0 < count)) {
                     do  {
-                        IDataWatchEvents_SinkHelper tempSinkHelper = ((IDataWatchEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        IDataWatchEvents_SinkHelper tempSinkHelper = ((IDataWatchEvents_SinkHelper)(m_aEventSinkHelpers[index]));
                         // Delegate equality compares target and method, so a separately created
                         // delegate for the same method matches. Only the first match is removed. A
                         // handler that was never added leaves everything unchanged.
                         if (((tempSinkHelper.m_FoundDelegate != null) 
                                     && tempSinkHelper.m_FoundDelegate.Equals(handler))) {
-                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_aEventSinkHelpers.RemoveAt(index);
                             // This disconnects only this sink; the other handlers stay advised on
                             // the shared connection point.
                             m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((1 < tempCounter)) {
+                            if ((1 < count)) {
                                 break;
                             }
                             // With no sinks left, the connection point is released and both fields
@@ -85,9 +85,9 @@ namespace WSESSIONLib {
                             m_aEventSinkHelpers = null;
                             break;
                         }
-                        tempCounter2 = (tempCounter2 + 1);
+                        index = (index + 1);
                     }
-                    while ((tempCounter2 < tempCounter));
+                    while ((index < count));
                 }
             }
             finally {
@@ -176,16 +176,16 @@ namespace WSESSIONLib {
                     return;
                 }
                 // Captured before removal: a value of 1 means this removal leaves no sinks.
-                int tempCounter = m_aEventSinkHelpers.Count;
-                int tempCounter2 = 0;
-                if ((0 < tempCounter)) {
+                int count = m_aEventSinkHelpers.Count;
+                int index = 0;
+                if ((0 < count)) {
                     do  {
-                        ICaptureEvents_SinkHelper tempSinkHelper = ((ICaptureEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        ICaptureEvents_SinkHelper tempSinkHelper = ((ICaptureEvents_SinkHelper)(m_aEventSinkHelpers[index]));
                         if (((tempSinkHelper.m_FullDelegate != null) 
                                     && tempSinkHelper.m_FullDelegate.Equals(handler))) {
-                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((1 < tempCounter)) {
+                            if ((1 < count)) {
                                 break;
                             }
                             // The last handler is gone, so the connection point is released and
@@ -195,9 +195,9 @@ namespace WSESSIONLib {
                             m_aEventSinkHelpers = null;
                             break;
                         }
-                        tempCounter2 = (tempCounter2 + 1);
+                        index = (index + 1);
                     }
-                    while ((tempCounter2 < tempCounter));
+                    while ((index < count));
                 }
             }
             finally {
@@ -280,16 +280,16 @@ namespace WSESSIONLib {
                     return;
                 }
                 // Captured before removal: a value of 1 means this removal leaves no sinks.
-                int tempCounter = m_aEventSinkHelpers.Count;
-                int tempCounter2 = 0;
-                if ((0 < tempCounter)) {
+                int count = m_aEventSinkHelpers.Count;
+                int index = 0;
+                if ((0 < count)) {
                     do  {
-                        ITriggerEvents_SinkHelper tempSinkHelper = ((ITriggerEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        ITriggerEvents_SinkHelper tempSinkHelper = ((ITriggerEvents_SinkHelper)(m_aEventSinkHelpers[index]));
                         if (((tempSinkHelper.m_ChangeDelegate != null) 
                                     && tempSinkHelper.m_ChangeDelegate.Equals(handler))) {
-                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((1 < tempCounter)) {
+                            if ((1 < count)) {
                                 break;
                             }
                             // The last handler is gone, so the connection point is released and
@@ -299,9 +299,9 @@ namespace WSESSIONLib {
                             m_aEventSinkHelpers = null;
                             break;
                         }
-                        tempCounter2 = (tempCounter2 + 1);
+                        index = (index + 1);
                     }
-                    while ((tempCounter2 < tempCounter));
+                    while ((index < count));
                 }
             }
             finally {
@@ -386,16 +386,16 @@ namespace WSESSIONLib {
                 }
                 // This counts sinks of both kinds. With one click and one double-click handler,
                 // removing either leaves the connection point open.
-                int tempCounter = m_aEventSinkHelpers.Count;
-                int tempCounter2 = 0;
-                if ((0 < tempCounter)) {
+                int count = m_aEventSinkHelpers.Count;
+                int index = 0;
+                if ((0 < count)) {
                     do  {
-                        IHotSpotEvents_SinkHelper tempSinkHelper = ((IHotSpotEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        IHotSpotEvents_SinkHelper tempSinkHelper = ((IHotSpotEvents_SinkHelper)(m_aEventSinkHelpers[index]));
                         if (((tempSinkHelper.m_DblClickDelegate != null) 
                                     && tempSinkHelper.m_DblClickDelegate.Equals(handler))) {
-                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((1 < tempCounter)) {
+                            if ((1 < count)) {
                                 break;
                             }
                             // This is reached only when the removed sink was the only one of
@@ -405,9 +405,9 @@ namespace WSESSIONLib {
                             m_aEventSinkHelpers = null;
                             break;
                         }
-                        tempCounter2 = (tempCounter2 + 1);
+                        index = (index + 1);
                     }
-                    while ((tempCounter2 < tempCounter));
+                    while ((index < count));
                 }
             }
             finally {
@@ -439,16 +439,16 @@ namespace WSESSIONLib {
                 }
                 // This counts sinks of both kinds, so removing the last Click handler keeps the
                 // connection point while any DblClick handler remains.
-                int tempCounter = m_aEventSinkHelpers.Count;
-                int tempCounter2 = 0;
-                if ((0 < tempCounter)) {
+                int count = m_aEventSinkHelpers.Count;
+                int index = 0;
+                if ((0 < count)) {
                     do  {
-                        IHotSpotEvents_SinkHelper tempSinkHelper = ((IHotSpotEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        IHotSpotEvents_SinkHelper tempSinkHelper = ((IHotSpotEvents_SinkHelper)(m_aEventSinkHelpers[index]));
                         if (((tempSinkHelper.m_ClickDelegate != null) 
                                     && tempSinkHelper.m_ClickDelegate.Equals(handler))) {
-                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((1 < tempCounter)) {
+                            if ((1 < count)) {
                                 break;
                             }
                             // This is reached only when no DblClick or Click sink remains.
@@ -457,9 +457,9 @@ namespace WSESSIONLib {
                             m_aEventSinkHelpers = null;
                             break;
                         }
-                        tempCounter2 = (tempCounter2 + 1);
+                        index = (index + 1);
                     }
-                    while ((tempCounter2 < tempCounter));
+                    while ((index < count));
                 }
             }
             finally {
@@ -547,16 +547,16 @@ namespace WSESSIONLib {
                     return;
                 }
                 // Captured before removal: a value of 1 means this removal leaves no sinks.
-                int tempCounter = m_aEventSinkHelpers.Count;
-                int tempCounter2 = 0;
-                if ((0 < tempCounter)) {
+                int count = m_aEventSinkHelpers.Count;
+                int index = 0;
+                if ((0 < count)) {
                     do  {
-                        _DDockBarEvents_SinkHelper tempSinkHelper = ((_DDockBarEvents_SinkHelper)(m_aEventSinkHelpers[tempCounter2]));
+                        _DDockBarEvents_SinkHelper tempSinkHelper = ((_DDockBarEvents_SinkHelper)(m_aEventSinkHelpers[index]));
                         if (((tempSinkHelper.m_HeightChangedDelegate != null) 
                                     && tempSinkHelper.m_HeightChangedDelegate.Equals(handler))) {
-                            m_aEventSinkHelpers.RemoveAt(tempCounter2);
+                            m_aEventSinkHelpers.RemoveAt(index);
                             m_ConnectionPoint.Unadvise(tempSinkHelper.m_dwCookie);
-                            if ((1 < tempCounter)) {
+                            if ((1 < count)) {
                                 break;
                             }
                             // The last handler is gone, so the connection point is released and
@@ -566,9 +566,9 @@ namespace WSESSIONLib {
                             m_aEventSinkHelpers = null;
                             break;
                         }
-                        tempCounter2 = (tempCounter2 + 1);
+                        index = (index + 1);
                     }
-                    while ((tempCounter2 < tempCounter));
+                    while ((index < count));
                 }
             }
             finally {
