@@ -38,9 +38,9 @@ namespace WSESSIONLib
         //     Raises the RequestLockSize event.
         //
         // Parameters:
-        //   a:
+        //   LockSize:
         //     The value of the VARIANT_BOOL parameter of the RequestLockSize event.
-        public void RequestLockSize(bool a)
+        public void RequestLockSize(bool LockSize)
         {
             // All event methods here follow one rule: call the stored handler only if one is set,
             // otherwise return quietly. A missing handler is never an error, and the event is
@@ -49,7 +49,7 @@ namespace WSESSIONLib
             {
                 // The field is read once for the check and again for the call. If another thread
                 // clears it in between, the call sees null and throws NullReferenceException.
-                m_RequestLockSizeDelegate(a);
+                m_RequestLockSizeDelegate(LockSize);
                 return;
             }
 
@@ -59,13 +59,13 @@ namespace WSESSIONLib
         //     Raises the RequestEnable event.
         //
         // Parameters:
-        //   a:
+        //   Enable:
         //     The value of the VARIANT_BOOL parameter of the RequestEnable event.
-        public void RequestEnable(bool a)
+        public void RequestEnable(bool Enable)
         {
             if (m_RequestEnableDelegate != null)
             {
-                m_RequestEnableDelegate(a);
+                m_RequestEnableDelegate(Enable);
                 return;
             }
 
@@ -75,19 +75,19 @@ namespace WSESSIONLib
         //     Raises the RequestAlwaysOnTop event.
         //
         // Parameters:
-        //   a:
+        //   OnTop:
         //     The value of the VARIANT_BOOL parameter of the RequestAlwaysOnTop event.
         //
-        //   b:
+        //   Changed:
         //     The value of the ref VARIANT_BOOL parameter of the RequestAlwaysOnTop event.
-        public void RequestAlwaysOnTop(bool a, ref bool b)
+        public void RequestAlwaysOnTop(bool OnTop, ref bool Changed)
         {
             if (m_RequestAlwaysOnTopDelegate != null)
             {
-                // b is passed by ref, so a value the handler writes into it is what the caller
-                // sees once this method returns. With no handler set, b keeps the value the caller
-                // sent.
-                m_RequestAlwaysOnTopDelegate(a, ref b);
+                // Changed is passed by ref, so a value the handler writes into it is what the
+                // caller sees once this method returns. With no handler set, Changed keeps the
+                // value the caller sent.
+                m_RequestAlwaysOnTopDelegate(OnTop, ref Changed);
                 return;
             }
 
@@ -97,15 +97,15 @@ namespace WSESSIONLib
         //     Raises the ShowStatusBar event.
         //
         // Parameters:
-        //   a:
+        //   show:
         //     The value of the ref VARIANT_BOOL parameter of the ShowStatusBar event.
-        public void ShowStatusBar(ref bool a)
+        public void ShowStatusBar(ref bool show)
         {
             if (m_ShowStatusBarDelegate != null)
             {
-                // a is passed by ref; the handler's write to it reaches the caller. With no
-                // handler, a comes back unchanged.
-                m_ShowStatusBarDelegate(ref a);
+                // show is passed by ref; the handler's write to it reaches the caller. With no
+                // handler, show comes back unchanged.
+                m_ShowStatusBarDelegate(ref show);
                 return;
             }
 
@@ -115,16 +115,16 @@ namespace WSESSIONLib
         //     Raises the Another event.
         //
         // Parameters:
-        //   a:
+        //   Filename:
         //     The value of the BSTR parameter of the Another event.
         //
-        //   b:
+        //   ShowPrompt:
         //     The value of the VARIANT_BOOL parameter of the Another event.
-        public void Another(string a, bool b)
+        public void Another(string Filename, bool ShowPrompt)
         {
             if (m_AnotherDelegate != null)
             {
-                m_AnotherDelegate(a, b);
+                m_AnotherDelegate(Filename, ShowPrompt);
                 return;
             }
 
@@ -146,27 +146,27 @@ namespace WSESSIONLib
         //     Raises the RequestResize event.
         //
         // Parameters:
-        //   a:
+        //   x:
         //     The value of the long parameter of the RequestResize event.
         //
-        //   b:
+        //   y:
         //     The value of the long parameter of the RequestResize event.
         //
-        //   c:
+        //   width:
         //     The value of the long parameter of the RequestResize event.
         //
-        //   d:
+        //   depth:
         //     The value of the long parameter of the RequestResize event.
         //
-        //   e:
+        //   state:
         //     The value of the long parameter of the RequestResize event.
-        public void RequestResize(int a, int b, int c, int d, int e)
+        public void RequestResize(int x, int y, int width, int depth, int state)
         {
             // The five values go to the handler unchanged and in the same order; no range or sign
             // check is made here.
             if (m_RequestResizeDelegate != null)
             {
-                m_RequestResizeDelegate(a, b, c, d, e);
+                m_RequestResizeDelegate(x, y, width, depth, state);
                 return;
             }
 
@@ -200,15 +200,15 @@ namespace WSESSIONLib
         //     Raises the RequireDockBar event.
         //
         // Parameters:
-        //   a:
+        //   where:
         //     The value of the unsigned short parameter of the RequireDockBar event.
-        public void RequireDockBar(short a)
+        public void RequireDockBar(short where)
         {
             // The value arrives as a signed short, so a value above 32767 shows up as a negative
             // number. For example, 40000 becomes -25536.
             if (m_RequireDockBarDelegate != null)
             {
-                m_RequireDockBarDelegate(a);
+                m_RequireDockBarDelegate(where);
                 return;
             }
 
@@ -230,16 +230,16 @@ namespace WSESSIONLib
         //     Raises the SaveAs event.
         //
         // Parameters:
-        //   a:
+        //   Filename:
         //     The value of the BSTR parameter of the SaveAs event.
         //
-        //   b:
+        //   ShowPrompt:
         //     The value of the VARIANT_BOOL parameter of the SaveAs event.
-        public void SaveAs(string a, bool b)
+        public void SaveAs(string Filename, bool ShowPrompt)
         {
             if (m_SaveAsDelegate != null)
             {
-                m_SaveAsDelegate(a, b);
+                m_SaveAsDelegate(Filename, ShowPrompt);
                 return;
             }
 
@@ -261,16 +261,16 @@ namespace WSESSIONLib
         //     Raises the Open event.
         //
         // Parameters:
-        //   a:
+        //   Filename:
         //     The value of the BSTR parameter of the Open event.
         //
-        //   b:
+        //   ShowPrompt:
         //     The value of the VARIANT_BOOL parameter of the Open event.
-        public void Open(string a, bool b)
+        public void Open(string Filename, bool ShowPrompt)
         {
             if (m_OpenDelegate != null)
             {
-                m_OpenDelegate(a, b);
+                m_OpenDelegate(Filename, ShowPrompt);
                 return;
             }
 
