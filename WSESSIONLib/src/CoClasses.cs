@@ -108,8 +108,8 @@ namespace WSESSIONLib
     /// </summary>
     [ComImport()]
     [Guid("C97F14D4-F23D-11D2-894C-00104BB0B2A0")]
-    [TypeLibType(2)]
-    [ClassInterface((short) 0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     public class DisplayAreaClass : IDisplayArea, DisplayArea
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
@@ -131,9 +131,9 @@ namespace WSESSIONLib
     /// entry must keep that terminator.
     /// </summary>
     [ComSourceInterfaces("WSESSIONLib._DDockBarEvents\0\0")]
-    [ClassInterface((short) 0)]
+    [ClassInterface(ClassInterfaceType.None)]
     [Guid("8FFB8CE9-6C86-11D1-AB39-00A024709830")]
-    [TypeLibType(0x22)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate | TypeLibTypeFlags.FControl)]
     [ComImport()]
     public class DockBarClass : _DDockBar, DockBar, _DDockBarEvents_Event
     {
@@ -152,8 +152,8 @@ namespace WSESSIONLib
     /// </summary>
     [ComImport()]
     [Guid("BD601D06-9304-11D1-8E7B-00A024E1383C")]
-    [TypeLibType(2)]
-    [ClassInterface((short) 0)]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None)]
     public class HotSpotsClass : IHotSpots, HotSpots, IEnumerable
     {
         /// <summary>
@@ -185,17 +185,17 @@ namespace WSESSIONLib
         /// breaks foreach.
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
-        [TypeLibFunc(1)]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         [DispId(-4)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalTypeRef=typeof(EnumeratorToEnumVariantMarshaler))]
         public virtual extern IEnumerator GetEnumerator();
     }
 
     /// <summary>
-    /// Creatable coclass (flag 2). Constructing it with new creates the COM object by this CLSID,
+    /// Creatable coclass. Constructing it with new creates the COM object by this CLSID,
     /// and every extern member is implemented by that object rather than in managed code.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)2)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("E482F019-8743-11D1-8E7B-00A024E1383C")]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComImportAttribute()]
@@ -263,11 +263,11 @@ namespace WSESSIONLib
     }
     
     /// <summary>
-    /// Flags 34 mark a creatable ActiveX control. ComSourceInterfaces lists the event interface
+    /// The flags mark a creatable ActiveX control. ComSourceInterfaces lists the event interface
     /// names separated by nulls, and the double null ends the list. Renaming or moving
     /// _DSessionEvents breaks the event hookup at run time, not at compile time.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)34)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate | System.Runtime.InteropServices.TypeLibTypeFlags.FControl)]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComSourceInterfacesAttribute("WSESSIONLib._DSessionEvents\0\0")]
     [System.Runtime.InteropServices.GuidAttribute("7C2B3FBE-1239-11D1-8E7A-00A024E1383C")]
@@ -535,7 +535,7 @@ namespace WSESSIONLib
     /// Creatable collection class. It also implements IEnumerable so that foreach over it uses the
     /// DISPID_NEWENUM enumerator below.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)2)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FCanCreate)]
     [System.Runtime.InteropServices.GuidAttribute("CEB551FA-6830-11D2-A556-00600870FC28")]
     [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     [System.Runtime.InteropServices.ComImportAttribute()]
@@ -561,11 +561,11 @@ namespace WSESSIONLib
         public virtual extern object Add([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Pattern, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Type, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Left, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Top, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Right, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct), System.Runtime.InteropServices.Optional()] object Bottom);
 
         /// <summary>
-        /// Implements IEnumerable.GetEnumerator by marshaling the component's IEnumVARIANT. Flag 1
-        /// hides the member from type browsers, but it is still callable.
+        /// Implements IEnumerable.GetEnumerator by marshaling the component's IEnumVARIANT.
+        /// FRestricted hides the member from type browsers, but it is still callable.
         /// </summary>
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute((short)1)]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         public virtual extern System.Collections.IEnumerator GetEnumerator();

@@ -13,8 +13,8 @@ namespace WSESSIONLib
     /// Renaming or reordering members is harmless, but changing an id is not.
     /// </summary>
     [ComImport()]
-    [InterfaceType(2)]
-    [TypeLibType(0x1000)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [Guid("BD601D04-9304-11D1-8E7B-00A024E1383C")]
     public interface IHotSpots
     {
@@ -39,7 +39,7 @@ namespace WSESSIONLib
         /// </summary>
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalTypeRef=typeof(EnumeratorToEnumVariantMarshaler))]
-        [TypeLibFunc(1)]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         [DispId(-4)]
         IEnumerator GetEnumerator();
     }
@@ -50,8 +50,8 @@ namespace WSESSIONLib
     /// </summary>
     [ComImport()]
     [Guid("2336DDC2-8DCF-11D1-8E7B-00A024E1383C")]
-    [InterfaceType(2)]
-    [TypeLibType(0x1000)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface IAutoWindow
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
@@ -115,9 +115,9 @@ namespace WSESSIONLib
     /// <summary>
     /// Text-capture control. Full is raised through ICaptureEvents when the capture fills up.
     /// </summary>
-    [InterfaceType(2)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [ComImport()]
-    [TypeLibType(0x1000)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [Guid("87012473-ED86-11D2-8947-00104BB0B2A0")]
     public interface ICapture
     {
@@ -145,8 +145,8 @@ namespace WSESSIONLib
         void Clear();
     }
 
-    [TypeLibType(0x1000)]
-    [InterfaceType(2)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [Guid("87012477-ED86-11D2-8947-00104BB0B2A0")]
     [ComImport()]
     public interface ICaptureEvents
@@ -166,10 +166,10 @@ namespace WSESSIONLib
     /// <summary>
     /// Source interface raised when watched data is found.
     /// </summary>
-    [InterfaceType(2)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [ComImport()]
     [Guid("036276C6-F174-11D2-894A-00104BB0B2A0")]
-    [TypeLibType(0x1000)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     public interface IDataWatchEvents
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
@@ -180,8 +180,8 @@ namespace WSESSIONLib
     [ComVisible(false)]
     public delegate void IDataWatchEvents_FoundEventHandler();
 
-    [InterfaceType(2)]
-    [TypeLibType(0x1000)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [Guid("C97F14D2-F23D-11D2-894C-00104BB0B2A0")]
     [ComImport()]
     public interface IDisplayArea
@@ -203,9 +203,9 @@ namespace WSESSIONLib
     /// <summary>
     /// Source interface for clicks on a hot spot. Click and DblClick keep ids 1 and 2.
     /// </summary>
-    [InterfaceType(2)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [ComImport()]
-    [TypeLibType(0x1000)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [Guid("8375C567-E748-11D2-8942-00104BB0B2A0")]
     public interface IHotSpotEvents
     {
@@ -229,8 +229,8 @@ namespace WSESSIONLib
     /// </summary>
     [ComImport()]
     [Guid("E482F017-8743-11D1-8E7B-00A024E1383C")]
-    [TypeLibType(0x1000)]
-    [InterfaceType(2)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     public interface ISelection
     {
         [MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
@@ -288,9 +288,9 @@ namespace WSESSIONLib
     /// <summary>
     /// Source interface raised when a trigger changes.
     /// </summary>
-    [InterfaceType(2)]
+    [InterfaceType(ComInterfaceType.InterfaceIsIDispatch)]
     [Guid("54040618-E28F-11D2-893A-00104BB0B2A0")]
-    [TypeLibType(0x1000)]
+    [TypeLibType(TypeLibTypeFlags.FDispatchable)]
     [ComImport()]
     public interface ITriggerEvents
     {
@@ -300,12 +300,12 @@ namespace WSESSIONLib
     }
 
     /// <summary>
-    /// Dispatch-only interface (flag 4096). Every call goes through IDispatch::Invoke by DispId, so
+    /// Dispatch-only interface. Every call goes through IDispatch::Invoke by DispId, so
     /// each DispId must match the component's type library. The declaration order of members has no
     /// effect on binding.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((System.Int16)(4096)))]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(2)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
     [System.Runtime.InteropServices.GuidAttribute("CEB551F8-6830-11D2-A556-00600870FC28")]
     [System.Runtime.InteropServices.ComImport()]
     public interface ITriggers
@@ -340,7 +340,7 @@ namespace WSESSIONLib
         /// assembly to resolve.
         /// </summary>
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.InteropServices.TypeLibFuncAttribute(((System.Int16)(1)))]
+        [System.Runtime.InteropServices.TypeLibFuncAttribute(System.Runtime.InteropServices.TypeLibFuncFlags.FRestricted)]
         [System.Runtime.InteropServices.DispIdAttribute(-4)]
         [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=1.0.5000.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
         System.Collections.IEnumerator GetEnumerator();
@@ -354,11 +354,11 @@ namespace WSESSIONLib
     public delegate void _DDockBarEvents_HeightChangedEventHandler();
     
     /// <summary>
-    /// Flags 4112 combine dispatchable with hidden. The bar's only declared dispatch member here is
+    /// The flags combine dispatchable with hidden. The bar's only declared dispatch member here is
     /// AboutBox.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)4112)]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(2)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable | System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
     [System.Runtime.InteropServices.GuidAttribute("8FFB8CE7-6C86-11D1-AB39-00A024709830")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _DDockBar
@@ -376,8 +376,8 @@ namespace WSESSIONLib
     /// Outgoing dispatch interface. A sink that receives these calls has to answer by DispId, so
     /// HeightChanged must keep DispId 1.
     /// </summary>
-    [System.Runtime.InteropServices.TypeLibTypeAttribute((short)4096)]
-    [System.Runtime.InteropServices.InterfaceTypeAttribute(2)]
+    [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
+    [System.Runtime.InteropServices.InterfaceTypeAttribute(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch)]
     [System.Runtime.InteropServices.GuidAttribute("8FFB8CE8-6C86-11D1-AB39-00A024709830")]
     [System.Runtime.InteropServices.ComImport()]
     public interface _DDockBarEvents
