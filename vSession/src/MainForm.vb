@@ -97,7 +97,7 @@ Partial Friend Class MainForm
         'dsp the top line of the screen
 
         Dim Window As WSESSIONLib.AutoWindow = wSession.Window
-        MessageBox.Show(Window.Text(0, 0, 79, 0, CType(0, WSESSIONLib.wTextLayoutEnum), CType(0, WSESSIONLib.wTextFormatEnum), 0, 0), "Top line of screen", MessageBoxButtons.OK)
+        MessageBox.Show(Window.Text(0, 0, 79, 0, WSESSIONLib.wTextLayoutEnum.wTextLayoutLines, WSESSIONLib.wTextFormatEnum.wTextFormatNone, 0, 0), "Top line of screen", MessageBoxButtons.OK)
 
     End Sub
 
