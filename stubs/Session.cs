@@ -126,9 +126,9 @@ namespace WSESSIONStub
             return value;
         }
 
-        public void set_Setting(string Name, string p1)
+        public void set_Setting(string Name, string Value)
         {
-            settings[Name] = p1;
+            settings[Name] = Value;
         }
 
         public void StoreSetting(string Name, string Value)
@@ -196,9 +196,9 @@ namespace WSESSIONStub
             return value;
         }
 
-        public void set_Variable(string Name, string p1)
+        public void set_Variable(string Name, string Value)
         {
-            variables[Name] = p1;
+            variables[Name] = Value;
         }
 
         public bool CanExit(ref int flags)

@@ -740,13 +740,13 @@ namespace AxWSESSIONLib
         /// Setter half of the component's named Variable property. C# cannot declare a property
         /// that takes a name argument, so the property appears as this method and get_Variable.
         /// </summary>
-        public virtual void set_Variable(string name, string param0)
+        public virtual void set_Variable(string name, string value)
         {
             if ((ocx == null))
             {
                 throw new AxHost.InvalidActiveXStateException("set_Variable", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ocx.set_Variable(name, param0);
+            ocx.set_Variable(name, value);
         }
         
         /// <summary>
@@ -806,13 +806,13 @@ namespace AxWSESSIONLib
         /// Setter half of the named Setting property. The name and the value are passed through as
         /// strings without checking.
         /// </summary>
-        public virtual void set_Setting(string name, string param0)
+        public virtual void set_Setting(string name, string value)
         {
             if ((ocx == null))
             {
                 throw new AxHost.InvalidActiveXStateException("set_Setting", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            ocx.set_Setting(name, param0);
+            ocx.set_Setting(name, value);
         }
         
         public virtual string get_Setting(string name)

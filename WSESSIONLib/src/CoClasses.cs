@@ -503,7 +503,7 @@ namespace WSESSIONLib
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(47)]
         [System.Runtime.CompilerServices.SpecialName()]
-        public virtual extern void set_Setting([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string p1);
+        public virtual extern void set_Setting([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Value);
 
         /// <summary>
         /// The getter and set_Variable below share DispId 48 because they are the get and put
@@ -516,12 +516,12 @@ namespace WSESSIONLib
         public virtual extern string get_Variable([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name);
 
         /// <summary>
-        /// The put half of the Variable property. p1 is the new value and is marshaled as a BSTR.
+        /// The put half of the Variable property. Value is the new value and is marshaled as a BSTR.
         /// </summary>
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
         [System.Runtime.InteropServices.DispIdAttribute(48)]
         [System.Runtime.CompilerServices.SpecialName()]
-        public virtual extern void set_Variable([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string p1);
+        public virtual extern void set_Variable([System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Name, [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Value);
 
         /// <summary>
         /// DispId -552 is DISPID_ABOUTBOX, the standard ActiveX about-box member.

@@ -211,7 +211,7 @@ namespace WSESSIONLib
 		[SpecialName]
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
 		[DispId(47)]
-		void set_Setting([In][MarshalAs(UnmanagedType.BStr)] string Name, [In][MarshalAs(UnmanagedType.BStr)] string p1);
+		void set_Setting([In][MarshalAs(UnmanagedType.BStr)] string Name, [In][MarshalAs(UnmanagedType.BStr)] string Value);
 
 		/// <summary>
 		/// The getter and setter share DispId 48, forming one indexed property keyed by Name; they
@@ -226,7 +226,7 @@ namespace WSESSIONLib
 		[SpecialName]
 		[MethodImpl(MethodImplOptions.PreserveSig | MethodImplOptions.InternalCall)]
 		[DispId(48)]
-		void set_Variable([In][MarshalAs(UnmanagedType.BStr)] string Name, [In][MarshalAs(UnmanagedType.BStr)] string p1);
+		void set_Variable([In][MarshalAs(UnmanagedType.BStr)] string Name, [In][MarshalAs(UnmanagedType.BStr)] string Value);
 
 		/// <summary>
 		/// DispId -552 is the standard about-box dispatch id, so containers can call it without
